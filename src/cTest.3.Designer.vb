@@ -1,0 +1,53 @@
+Partial Class cTest
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTest22 As Label
+    Friend WithEvents lblTest21 As Label
+    Friend WithEvents lblTest20 As Label
+    Friend WithEvents lblTest19 As Label
+    Friend WithEvents lblTest18 As Label
+    Friend WithEvents lblTest17 As Label
+    Friend WithEvents lblTest16 As Label
+    Friend WithEvents lblTest15 As Label
+    Friend WithEvents lblTest14 As Label
+    Friend WithEvents lblTest13 As Label
+    Friend WithEvents lblTest12 As Label
+    Friend WithEvents lblTest11 As Label
+    Friend WithEvents lblTest10 As Label
+    Friend WithEvents lblTest9 As Label
+    Friend WithEvents lblTest8 As Label
+    Friend WithEvents lblTest7 As Label
+    Friend WithEvents lblTest6 As Label
+    Friend WithEvents lblTest5 As Label
+    Friend WithEvents lblTest4 As Label
+    Friend WithEvents lblTest3 As Label
+    Friend WithEvents lblTest2 As Label
+    Friend WithEvents pnlAttaches As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents lblAttach1 As Label
+    Friend WithEvents lblAttach3 As Label
+    Friend WithEvents lblAttach2 As Label
+    Friend WithEvents lblTest1 As Label
+    Friend WithEvents lblQuestion1 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblFinish As Label
+    Friend WithEvents lblConfirm As Label
+    Friend WithEvents lblNext As Label
+    Friend WithEvents lblPrev As Label
+    Friend WithEvents lblPostpone As Label
+    Friend WithEvents lblPostponed As Label
+    Friend WithEvents lblHidden As Label
+    Friend WithEvents lblOpen As Label
+    Friend WithEvents lblNotAnswered As Label
+    Friend WithEvents lblAnswered As Label
+    Friend WithEvents PictureBox10 As PictureBox
+    Friend WithEvents PictureBox9 As PictureBox
+    Friend WithEvents PictureBox8 As PictureBox
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents PictureBox6 As PictureBox
+    Friend WithEvents picAnswer1 As PictureBox
+    Friend WithEvents picAnswer2 As PictureBox
+    Friend WithEvents picAnswer3 As PictureBox
+    Friend WithEvents lblAnswer1 As Label
+    Friend WithEvents lblAnswer2 As Label
+End Class

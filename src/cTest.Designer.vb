@@ -1,0 +1,54 @@
+Partial Class cTest
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents picTime4 As PictureBox
+    Friend WithEvents picTime3 As PictureBox
+    Friend WithEvents picTime2 As PictureBox
+    Friend WithEvents picTime1 As PictureBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents lblSecond As Label
+    Friend WithEvents lblMinute As Label
+    Friend WithEvents lblHour As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents pnlNumbers As Panel
+    Friend WithEvents Label84 As Label
+    Friend WithEvents lblTest100 As Label
+    Friend WithEvents lblTest99 As Label
+    Friend WithEvents lblTest98 As Label
+    Friend WithEvents lblTest97 As Label
+    Friend WithEvents lblTest96 As Label
+    Friend WithEvents lblTest95 As Label
+    Friend WithEvents lblTest94 As Label
+    Friend WithEvents lblTest93 As Label
+    Friend WithEvents lblTest92 As Label
+    Friend WithEvents lblTest91 As Label
+    Friend WithEvents lblTest90 As Label
+    Friend WithEvents lblTest89 As Label
+    Friend WithEvents lblTest88 As Label
+    Friend WithEvents lblTest87 As Label
+    Friend WithEvents lblTest86 As Label
+    Friend WithEvents lblTest85 As Label
+    Friend WithEvents lblTest84 As Label
+    Friend WithEvents lblTest83 As Label
+    Friend WithEvents lblTest82 As Label
+    Friend WithEvents lblTest81 As Label
+    Friend WithEvents lblTest80 As Label
+    Friend WithEvents lblTest79 As Label
+    Friend WithEvents lblTest78 As Label
+    Friend WithEvents lblTest77 As Label
+    Friend WithEvents lblTest76 As Label
+    Friend WithEvents lblTest75 As Label
+    Friend WithEvents lblTest74 As Label
+    Friend WithEvents lblTest73 As Label
+    Friend WithEvents lblTest72 As Label
+    Friend WithEvents lblTest71 As Label
+    Friend WithEvents lblTest70 As Label
+    Friend WithEvents lblTest69 As Label
+    Friend WithEvents lblTest68 As Label
+    Friend WithEvents lblTest67 As Label
+    Friend WithEvents lblTest66 As Label
+End Class

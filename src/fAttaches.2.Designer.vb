@@ -1,0 +1,49 @@
+Partial Class fAttaches
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtListener As System.Windows.Forms.TextBox
+    Friend WithEvents pnlItems As System.Windows.Forms.Panel
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents btnDownload21 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse21 As System.Windows.Forms.Button
+    Friend WithEvents btnClear21 As System.Windows.Forms.Button
+    Friend WithEvents txtUpload21 As System.Windows.Forms.TextBox
+    Friend WithEvents chkAccept21 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents btnDownload20 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse20 As System.Windows.Forms.Button
+    Friend WithEvents btnClear20 As System.Windows.Forms.Button
+    Friend WithEvents txtUpload20 As System.Windows.Forms.TextBox
+    Friend WithEvents chkAccept20 As System.Windows.Forms.CheckBox
+    Friend WithEvents btnDownload19 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse19 As System.Windows.Forms.Button
+    Friend WithEvents btnClear19 As System.Windows.Forms.Button
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txtUpload19 As System.Windows.Forms.TextBox
+    Friend WithEvents chkAccept19 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents btnDownload18 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowse18 As System.Windows.Forms.Button
+    Friend WithEvents btnClear18 As System.Windows.Forms.Button
+End Class

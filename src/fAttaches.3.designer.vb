@@ -1,0 +1,51 @@
+Partial Class fAttaches
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtUpload18 As TextBox
+    Friend WithEvents chkAccept18 As CheckBox
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents btnDownload17 As Button
+    Friend WithEvents btnBrowse17 As Button
+    Friend WithEvents btnClear17 As Button
+    Friend WithEvents txtUpload17 As TextBox
+    Friend WithEvents chkAccept17 As CheckBox
+    Friend WithEvents btnDownload16 As Button
+    Friend WithEvents btnBrowse16 As Button
+    Friend WithEvents btnClear16 As Button
+    Friend WithEvents Label42 As Label
+    Friend WithEvents txtUpload16 As TextBox
+    Friend WithEvents chkAccept16 As CheckBox
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents btnDownload15 As Button
+    Friend WithEvents btnBrowse15 As Button
+    Friend WithEvents btnClear15 As Button
+    Friend WithEvents txtUpload15 As TextBox
+    Friend WithEvents chkAccept15 As CheckBox
+    Friend WithEvents btnDownload14 As Button
+    Friend WithEvents btnBrowse14 As Button
+    Friend WithEvents btnClear14 As Button
+    Friend WithEvents Label38 As Label
+    Friend WithEvents txtUpload14 As TextBox
+    Friend WithEvents chkAccept14 As CheckBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents btnDownload13 As Button
+    Friend WithEvents btnBrowse13 As Button
+    Friend WithEvents btnClear13 As Button
+    Friend WithEvents txtUpload13 As TextBox
+    Friend WithEvents chkAccept13 As CheckBox
+    Friend WithEvents btnDownload12 As Button
+    Friend WithEvents btnBrowse12 As Button
+    Friend WithEvents btnClear12 As Button
+    Friend WithEvents Label35 As Label
+    Friend WithEvents txtUpload12 As TextBox
+    Friend WithEvents chkAccept12 As CheckBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents btnDownload11 As Button
+    Friend WithEvents btnBrowse11 As Button
+    Friend WithEvents btnClear11 As Button
+    Friend WithEvents txtUpload11 As TextBox
+    Friend WithEvents chkAccept11 As CheckBox
+End Class

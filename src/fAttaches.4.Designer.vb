@@ -1,0 +1,50 @@
+Partial Class fAttaches
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents btnDownload10 As Button
+    Friend WithEvents btnBrowse10 As Button
+    Friend WithEvents btnClear10 As Button
+    Friend WithEvents txtUpload10 As TextBox
+    Friend WithEvents chkAccept10 As CheckBox
+    Friend WithEvents btnDownload9 As Button
+    Friend WithEvents btnBrowse9 As Button
+    Friend WithEvents btnClear9 As Button
+    Friend WithEvents Label31 As Label
+    Friend WithEvents txtUpload9 As TextBox
+    Friend WithEvents chkAccept9 As CheckBox
+    Friend WithEvents Label26 As Label
+    Friend WithEvents Label27 As Label
+    Friend WithEvents btnDownload8 As Button
+    Friend WithEvents btnBrowse8 As Button
+    Friend WithEvents btnClear8 As Button
+    Friend WithEvents txtUpload8 As TextBox
+    Friend WithEvents chkAccept8 As CheckBox
+    Friend WithEvents btnDownload7 As Button
+    Friend WithEvents btnBrowse7 As Button
+    Friend WithEvents btnClear7 As Button
+    Friend WithEvents Label28 As Label
+    Friend WithEvents txtUpload7 As TextBox
+    Friend WithEvents chkAccept7 As CheckBox
+    Friend WithEvents btnDownload4 As Button
+    Friend WithEvents btnBrowse4 As Button
+    Friend WithEvents btnClear4 As Button
+    Friend WithEvents txtUpload4 As TextBox
+    Friend WithEvents chkAccept4 As CheckBox
+    Friend WithEvents btnDownload3 As Button
+    Friend WithEvents btnBrowse3 As Button
+    Friend WithEvents btnClear3 As Button
+    Friend WithEvents txtUpload3 As TextBox
+    Friend WithEvents chkAccept3 As CheckBox
+    Friend WithEvents btnDownload2 As Button
+    Friend WithEvents btnBrowse2 As Button
+    Friend WithEvents btnClear2 As Button
+    Friend WithEvents txtUpload2 As TextBox
+    Friend WithEvents chkAccept2 As CheckBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents btnDownload6 As Button
+    Friend WithEvents btnBrowse6 As Button
+    Friend WithEvents btnClear6 As Button
+End Class

@@ -1,0 +1,65 @@
+Imports System.IO
+Partial Public Class fAttaches
+    Inherits System.Windows.Forms.Form
+
+    Private Async Function DeleteImage(_update As Boolean, _u As String, _upload As String, _txt As TextBox) As Task(Of Boolean)
+
+        Dim deleted As Boolean
+        Try
+            ' The object name is "student_" plus the document id plus the file name, with no
+            ' separator. It must match the name UploadFile writes.
+            deleted = Await SF.DeleteAsync(SF.bucket, "student_" + FS.studentDoc.Id + GetFileName(_txt.Text))
+
+            If deleted = True Then
+                ' When _update is False, only the stored file is removed and the record fields
+                ' stay as they are.
+                If _update = True Then
+                    registerMap = New Dictionary(Of String, Object)
+                    registerMap.Add(_upload, "")
+                    registerMap.Add(_u, False)
+                    registerMap.Add("new", True)
+                    Await FS.db.Collection(FS.col).Document(FS.studentDoc.Id).UpdateAsync(registerMap)
+                End If
+                _txt.Text = ""
+            Else
+
+            End If
+        Catch exeption As Exception
+        End Try
+        ' Returns True whether the delete succeeded, failed or threw.
+        Return True
+    End Function
+
+    Private Async Sub UploadFile(_txt As TextBox, _u As String, _upload As String)
+        Try
+            If File.Exists(_txt.Text) Then
+
+                Dim uploaded As Boolean = Await SF.UploadAsync(_txt.Text, "student_" + FS.studentDoc.Id + GetFileName(_txt.Text))
+                If uploaded = True Then
+                    ' From here on the box holds only the file name, which DeleteImage needs to
+                    ' rebuild the object name.
+                    _txt.Text = GetFileName(_txt.Text)
+                    Try
+                        registerMap = New Dictionary(Of String, Object)
+                        registerMap.Add(_upload, GetFileName(_txt.Text))
+                        ' An empty _u sets only the file-name field, with no attached flag.
+                        If _u <> "" Then
+                            registerMap.Add(_u, True)
+                        End If
+
+                        registerMap.Add("new", True)
+                        Await FS.db.Collection(FS.col).Document(FS.studentDoc.Id).UpdateAsync(registerMap)
+                    Catch ex As Exception
+
+                    End Try
+                    MsgBox("Амжилттай хуулагдлаа.")
+                Else
+                    MsgBox("Файл хуулахад алдаа гарлаа.")
+                End If
+
+            End If
+        Catch exeption As Exception
+
+        End Try
+    End Sub
+End Class
