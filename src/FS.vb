@@ -12,7 +12,7 @@ Module FS
     Public db As FirestoreDb
     Public codeQuary, registerQuary As QuerySnapshot
     Public phoneDoc, studentDoc As DocumentSnapshot
-    Public json As String = If(fLogin.mainAccount, "<SERVICE_ACCOUNT_JSON>", "<TEST_SERVICE_ACCOUNT_JSON>")
+    Public json As String = If(fLogin.mainAccount, "<SERVICE_ACCOUNT_JSON>", IO.File.ReadAllText(Environment.GetEnvironmentVariable("TESTSTUDENT_CREDENTIALS")))
     Public prID As String = If(fLogin.mainAccount, "<PROJECT_ID>", "<TEST_PROJECT_ID>")
 
     Public studentQuery, trainingQuery, trainingTypesQuery As QuerySnapshot

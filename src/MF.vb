@@ -48,7 +48,7 @@ Module MF
         ' fail.
         Return _text.Count = 0
     End Function
-    Public Function CheckUsername(_text As String, _rv As String) As Boolean
+    Public Function CheckUsername(_text As String, Optional _rv As String = "") As Boolean
         _text = _text.Replace(" ", "")
         _rv = _text
         ' Only the scanning copy is lowercased, so _rv keeps the letter case as typed.
@@ -145,8 +145,8 @@ Module MF
     End Function
     Public Function GetFileName(ByVal _fullName As String) As String
         If _fullName = Nothing Then Return ""
-        If _fullName.Contains("\") = True Then
-            Return _fullName.Substring(_fullName.LastIndexOf("\") + 1)
+        If _fullName.Contains(IO.Path.DirectorySeparatorChar) = True Then
+            Return _fullName.Substring(_fullName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
         Else
             Return _fullName
         End If

@@ -293,13 +293,13 @@ Partial Public Class cTest
         End If
 
         Try
-            If Not IO.Directory.Exists(Application.StartupPath & "\Images") Then
-                IO.Directory.CreateDirectory(Application.StartupPath & "\Images")
+            If Not IO.Directory.Exists(IO.Path.Combine(Application.StartupPath, "Images")) Then
+                IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Images"))
             End If
             ' Each slot writes its own file (test_0 to test_3.jpg), so the four images never
             ' overwrite each other. Showing a later question reuses the same files.
-            If Await SF.DownloadAsync(SF.bucket, "test_" & _name, Application.StartupPath & "\Images\test_" & _index & ".jpg", _lbl) Then
-                SetImage(Application.StartupPath & "\Images\test_" & _index & ".jpg", _pic, False)
+            If Await SF.DownloadAsync(SF.bucket, "test_" & _name, IO.Path.Combine(Application.StartupPath, "Images", "test_" & _index & ".jpg"), _lbl) Then
+                SetImage(IO.Path.Combine(Application.StartupPath, "Images", "test_" & _index & ".jpg"), _pic, False)
             Else
                 _pic.Image = Nothing
             End If

@@ -227,8 +227,8 @@ Public Class fGeneral
     Private Async Sub fileUpload_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles fileUpload.FileOk
 
         Try
-            System.IO.File.Copy(fileUpload.FileName, Application.StartupPath + "\images" + fileUpload.FileName.Substring(fileUpload.FileName.LastIndexOf("\")), True)
-            fileUpload.FileName = Application.StartupPath + "\images" + fileUpload.FileName.Substring(fileUpload.FileName.LastIndexOf("\"))
+            System.IO.File.Copy(fileUpload.FileName, IO.Path.Combine(Application.StartupPath, "images", IO.Path.GetFileName(fileUpload.FileName)), True)
+            fileUpload.FileName = IO.Path.Combine(Application.StartupPath, "images", IO.Path.GetFileName(fileUpload.FileName))
         Catch ex As Exception
             MsgBox("Зураг хуулагдсангүй")
             Exit Sub
@@ -240,7 +240,7 @@ Public Class fGeneral
         UploadImage()
 
         Try
-            System.IO.File.Delete(Application.StartupPath + "\images" + fileUpload.FileName.Substring(fileUpload.FileName.LastIndexOf("\")))
+            System.IO.File.Delete(IO.Path.Combine(Application.StartupPath, "images", IO.Path.GetFileName(fileUpload.FileName)))
         Catch ex As Exception
         End Try
     End Sub
@@ -260,12 +260,12 @@ Public Class fGeneral
         End If
 
         Try
-            If Not System.IO.Directory.Exists(Application.StartupPath & "\Images") Then
-                System.IO.Directory.CreateDirectory(Application.StartupPath & "\Images")
+            If Not System.IO.Directory.Exists(IO.Path.Combine(Application.StartupPath, "Images")) Then
+                System.IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Images"))
             End If
 
-            If Await SF.DownloadAsync(SF.bucket, "student_" & studentDoc.Id & _name, Application.StartupPath & "\Images\Student" & _index & ".jpg", _lbl) Then
-                SetImage(Application.StartupPath & "\Images\Student" & _index & ".jpg", _pic, False)
+            If Await SF.DownloadAsync(SF.bucket, "student_" & studentDoc.Id & _name, IO.Path.Combine(Application.StartupPath, "Images", "Student" & _index & ".jpg"), _lbl) Then
+                SetImage(IO.Path.Combine(Application.StartupPath, "Images", "Student" & _index & ".jpg"), _pic, False)
             Else
                 _pic.Image = Nothing
             End If

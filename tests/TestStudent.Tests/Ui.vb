@@ -1,0 +1,101 @@
+' Test helpers. Each test runs on a UI thread of its own (so My.Forms gives it fresh forms), on a
+' fresh copy of the seed data, and answers the program's message boxes and dialogs itself.
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module Ui
+    Public ReadOnly Root As String = FindRoot()
+    ''' <summary>The texts of the message boxes shown so far in this test.</summary>
+    Public Messages As New List(Of String)
+    ''' <summary>Answers a modal form (a dialog, not a message box); True when it handled it.</summary>
+    Public OnDialog As Func(Of Form, Boolean)
+    Public Data As String
+
+    Private Function FindRoot() As String
+        Dim dir = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "stubs", "seed.json"))
+            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Environment.SetEnvironmentVariable("TESTSTUDENT_CREDENTIALS", Path.Combine(dir, "stubs", "credentials.json"))
+        Return dir
+    End Function
+
+    ''' <summary>Runs body on a new UI thread, connected to a fresh copy of the seed.</summary>
+    Sub Run(body As Action)
+        Dim err As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                Messages = New List(Of String)
+                OnDialog = Nothing
+                Data = Path.GetTempFileName()
+                File.Copy(Path.Combine(Root, "stubs", "seed.json"), Data, True)
+                Environment.SetEnvironmentVariable("FIRESTORE_DATA", Data)
+                Dim answer As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler answer.Tick, AddressOf AnswerDialogs
+                answer.Start()
+                Try
+                    FS.ConnectDatabase()
+                    body()
+                Catch ex As Exception
+                    err = ex
+                Finally
+                    answer.Stop()
+                    For Each f In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
+    End Sub
+
+    Private Sub AnswerDialogs(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = DialogResult.OK
+                f.Close()
+            ElseIf OnDialog IsNot Nothing Then
+                OnDialog(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the UI thread work until the condition holds.</summary>
+    Sub Pump(condition As Func(Of Boolean), Optional seconds As Integer = 10)
+        Dim until = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > until Then Throw New TimeoutException("Waited " & seconds & " s in vain")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Reads a document of the data file as the program last wrote it.</summary>
+    Function Doc(collection As String, id As String) As Dictionary(Of String, Object)
+        Return FS.db.Collection(collection).Document(id).GetSnapshotAsync().Result.ToDictionary()
+    End Function
+
+    ''' <summary>Logs in through fLogin as the program does and waits for the main window.</summary>
+    Sub LogIn(username As String, password As String)
+        Forms.fLogin.Show()
+        Forms.fLogin.txtUsername.Text = username
+        Forms.fLogin.txtPassword.Text = password
+        Forms.fLogin.btnLogin.PerformClick()
+        Pump(Function() Forms.fStudent.Visible)
+    End Sub
+
+    ''' <summary>The program's default form instances (My.Forms) of this thread.</summary>
+    ReadOnly Property Forms As TestStudent.My.MyProject.MyForms
+        Get
+            Return TestStudent.My.MyProject.Forms
+        End Get
+    End Property
+End Module
