@@ -96,8 +96,8 @@ Partial Public Class cTest
         ' time is treated as seconds. For 3725 the display is 01:02:05. It is drawn before the
         ' decrement, so 00:00:00 shows on the tick that finishes the test.
         lblHour.Text = (time \ 3600).ToString("00")
-        lblMinute.Text = ((time - (time \ 3600 * 3600)) \ 60).ToString("00")
-        lblSecond.Text = (time - (time \ 60 * 60)).ToString("00")
+        lblMinute.Text = ((time - ((time \ 3600) * 3600)) \ 60).ToString("00")
+        lblSecond.Text = (time - ((time \ 60) * 60)).ToString("00")
         If time = 0 Then
             ' Blinking may have left the indicators hidden, so they are forced visible before
             ' finishing.
