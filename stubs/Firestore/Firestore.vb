@@ -270,7 +270,7 @@ Namespace Google.Cloud.Firestore
 
     Public Class DocumentSnapshot
         Public ReadOnly Property Id As String
-        Friend ReadOnly Map As Dictionary(Of String, Object)
+        <JsonProperty> Friend ReadOnly Map As Dictionary(Of String, Object)
 
         Friend Sub New(id As String, map As Dictionary(Of String, Object))
             Me.Id = id

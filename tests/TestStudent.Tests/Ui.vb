@@ -12,6 +12,8 @@ Module Ui
     Public Messages As New List(Of String)
     ''' <summary>Answers a modal form (a dialog, not a message box); True when it handled it.</summary>
     Public OnDialog As Func(Of Form, Boolean)
+    ''' <summary>Picks the button that answers a message box, from its text (OK when Nothing).</summary>
+    Public Reply As Func(Of String, DialogResult)
     Public Data As String
 
     Private Function FindRoot() As String
@@ -31,6 +33,7 @@ Module Ui
                 SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                 Messages = New List(Of String)
                 OnDialog = Nothing
+                Reply = Nothing
                 Data = Path.GetTempFileName()
                 File.Copy(Path.Combine(Root, "stubs", "seed.json"), Data, True)
                 Environment.SetEnvironmentVariable("FIRESTORE_DATA", Data)
@@ -59,8 +62,9 @@ Module Ui
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = DialogResult.OK
+                Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                Messages.Add(text)
+                f.DialogResult = If(Reply Is Nothing, DialogResult.OK, Reply(text))
                 f.Close()
             ElseIf OnDialog IsNot Nothing Then
                 OnDialog(f)
