@@ -13,7 +13,7 @@ Module FS
     Public codeQuary, registerQuary As QuerySnapshot
     Public phoneDoc, studentDoc As DocumentSnapshot
     Public json As String = If(fLogin.mainAccount, "<SERVICE_ACCOUNT_JSON>", IO.File.ReadAllText(Environment.GetEnvironmentVariable("TESTSTUDENT_CREDENTIALS")))
-    Public prID As String = If(fLogin.mainAccount, "<PROJECT_ID>", "<TEST_PROJECT_ID>")
+    Public prID As String = If(fLogin.mainAccount, "<PROJECT_ID>", "teststudent-development")
 
     Public studentQuery, trainingQuery, trainingTypesQuery As QuerySnapshot
 

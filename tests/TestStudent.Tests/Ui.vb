@@ -30,7 +30,8 @@ Module Ui
         Dim err As Exception = Nothing
         Dim t As New Thread(
             Sub()
-                SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                WindowsFormsSynchronizationContext.AutoInstall = False
+                SynchronizationContext.SetSynchronizationContext(New ThreadContext())
                 Messages = New List(Of String)
                 OnDialog = Nothing
                 Reply = Nothing
@@ -57,6 +58,31 @@ Module Ui
         t.Join()
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
+
+    ''' <summary>
+    ''' Runs Await continuations on this test's UI thread. Mono's WindowsFormsSynchronizationContext
+    ''' posts to one control made on the first UI thread, which is gone after the first test.
+    ''' </summary>
+    Private Class ThreadContext
+        Inherits SynchronizationContext
+        Private ReadOnly target As New Control()
+
+        Sub New()
+            target.CreateControl()
+        End Sub
+
+        Public Overrides Sub Post(d As SendOrPostCallback, state As Object)
+            target.BeginInvoke(d, state)
+        End Sub
+
+        Public Overrides Sub Send(d As SendOrPostCallback, state As Object)
+            target.Invoke(d, state)
+        End Sub
+
+        Public Overrides Function CreateCopy() As SynchronizationContext
+            Return Me
+        End Function
+    End Class
 
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form).ToList()
@@ -95,6 +121,26 @@ Module Ui
         Forms.fLogin.btnLogin.PerformClick()
         Pump(Function() Forms.fStudent.Visible)
     End Sub
+
+    ''' <summary>Clicks button; in the file dialog it opens, the user confirms file (FileOk is raised as the dialog raises it).</summary>
+    Sub Choose(button As Button, dialog As FileDialog, file As String)
+        OnDialog = Function(f)
+                       OnDialog = Nothing
+                       f.BeginInvoke(Sub()
+                                         dialog.FileName = file
+                                         GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
+                                         f.Close()
+                                     End Sub)
+                       Return True
+                   End Function
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Lets the UI work until the task (e.g. an SF call) is done and gives its result.</summary>
+    Function Wait(Of T)(task As Task(Of T)) As T
+        Pump(Function() task.IsCompleted)
+        Return task.Result
+    End Function
 
     ''' <summary>The program's default form instances (My.Forms) of this thread.</summary>
     ReadOnly Property Forms As TestStudent.My.MyProject.MyForms
