@@ -17,7 +17,7 @@ Module Ui
     Public Data As String
 
     Private Function FindRoot() As String
-        Dim dir = AppDomain.CurrentDomain.BaseDirectory
+        Dim dir = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
         Do Until File.Exists(Path.Combine(dir, "stubs", "seed.json"))
             dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
         Loop
