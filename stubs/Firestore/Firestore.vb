@@ -340,7 +340,8 @@ Namespace Google.Cloud.Firestore
         End Sub
 
         Friend Sub Fire()
-            ThreadPool.QueueUserWorkItem(
+            ' A thread of its own, so a callback that blocks holds up no other listener.
+            Dim worker As New Thread(
                 Sub()
                     SyncLock gate
                         Dim snapshot = read()
@@ -353,7 +354,8 @@ Namespace Google.Cloud.Firestore
                             ' A failing callback ends only that delivery, as a faulted listen would.
                         End Try
                     End SyncLock
-                End Sub)
+                End Sub) With {.IsBackground = True}
+            worker.Start()
         End Sub
     End Class
 
