@@ -51,6 +51,7 @@ Module Ui
                     For Each f In Application.OpenForms.Cast(Of Form).ToList()
                         f.Dispose()
                     Next
+                    File.Delete(Data)
                 End Try
             End Sub)
         t.SetApartmentState(ApartmentState.STA)
