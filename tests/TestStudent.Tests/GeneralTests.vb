@@ -101,10 +101,12 @@ Public Class GeneralTests
         Ui.Run(Sub()
                    Assert.True(Wait(SF.UploadAsync(Picture("face2.png", 100, 50), "student_student1face2.png")))
                    FS.db.Collection("student").Document("student1").UpdateAsync("image", "face2.png")
+                   Dim shown = Path.Combine(Application.StartupPath, "Images", "Student0.jpg")
+                   File.Delete(shown)
                    Dim f = Page()
                    Pump(Function() f.picImage.Image IsNot Nothing)
                    Assert.Equal(New Size(100, 50), f.picImage.Image.Size)
-                   Assert.True(File.Exists(Path.Combine(Application.StartupPath, "images", "Student0.jpg")))
+                   Assert.True(File.Exists(shown))
                End Sub)
     End Sub
 End Class
