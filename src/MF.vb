@@ -160,13 +160,16 @@ Module MF
             Next
         Next
         img.Dispose()
-        tempImg = ChangeSize(tempImg, _pic)
+        Dim sized As Bitmap = ChangeSize(tempImg, _pic)
+        If sized IsNot tempImg Then tempImg.Dispose()
+        tempImg = sized
         ' A picture that fits is shown centred at its own size. Otherwise the box zooms it.
         If tempImg.Width <= _pic.Width And tempImg.Height <= _pic.Height Then
             _pic.SizeMode = PictureBoxSizeMode.CenterImage
         Else
             _pic.SizeMode = PictureBoxSizeMode.Zoom
         End If
+        If _pic.Image IsNot Nothing Then _pic.Image.Dispose()
         _pic.Image = tempImg
         If _save = True Then tempImg.Save(_file)
         Return _file
@@ -212,8 +215,8 @@ Module MF
             _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 2))
             _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 3))
             _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 4))
-            If _column > 4 Then _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 5))
-            If _column > 5 Then _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 6))
+            If _column > 5 Then _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 5))
+            If _column > 6 Then _lv.Items(_lv.Items.Count - 1).SubItems.Add(GetValueOfTab(_data, i + 6))
         Next
     End Sub
     Public Function GetListViewValues(_lv As ListView, _rv As String) As String

@@ -103,8 +103,7 @@ Partial Class cCode
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(586, 21)
         Me.Label4.TabIndex = 303
-        Me.Label4.Text = "- Хэрэв програмыг хаавал мөн тухайн үеийн хариулсан байдлаар дуусах болно.""" &
-    " &"
+        Me.Label4.Text = "- Хэрэв програмыг хаавал мөн тухайн үеийн хариулсан байдлаар дуусах болно."
         '
         'Label5
         '

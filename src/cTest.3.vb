@@ -3,8 +3,8 @@ Partial Public Class cTest
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' deactiveCount is reset only here, so returning to the window never clears an earlier
-    ''' departure.
+    ''' deactiveCount is reset here and when the student declines the program's own question to
+    ''' close or finish, so returning to the window never clears an earlier departure.
     ''' </summary>
     Private Sub cTest_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         deactiveCount = 0
@@ -87,10 +87,12 @@ Partial Public Class cTest
             Dim answer As DialogResult = MessageBox.Show("Цонхыг хааснаар таны шалгалт одоогийн хариулсан байдлаар дуусах болно. Цонхыг хаах уу?", "VALNERIO", MessageBoxButtons.YesNoCancel)
             If answer = DialogResult.Yes Then
                 Call FinishTest()
+                tmrCheck.Stop()
             Else
                 e.Cancel = True
+                ' The box itself took the focus from the window while it asked; that is no departure.
+                deactiveCount = 0
             End If
-            tmrCheck.Stop()
         End If
     End Sub
 

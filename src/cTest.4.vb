@@ -217,6 +217,9 @@ Partial Public Class cTest
         If deactiveCount < 1 Then
             If MessageBox.Show("Та шалгалтаа дуусгахдаа итгэлтэй байна уу?", "VALNERIO", MessageBoxButtons.YesNoCancel) = vbYes Then
                 FinishTest()
+            Else
+                ' The box itself took the focus from the window while it asked; that is no departure.
+                deactiveCount = 0
             End If
         Else
             FinishTest()

@@ -10,7 +10,8 @@ Partial Public Class fAttaches
 
         FCL = colRef.Listen(Sub(snapshot)
                                 If Not snapshot.Exists Then
-                                    fLogin.Close()
+                                    Invoke(Sub() fLogin.Close())
+                                    Return
                                 End If
 
                                 registerMap = snapshot.ToDictionary

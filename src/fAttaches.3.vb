@@ -19,9 +19,11 @@ Partial Public Class fAttaches
         Try
             If Not registerMap.Keys.Contains("name") Then
                 fLogin.Close()
+                Return
             End If
         Catch ex As Exception
             fLogin.Close()
+            Return
         End Try
         ' Each value is found by its key's position in Keys and then read at that position in
         ' Values. This relies on both collections listing entries in the same order. Reading
@@ -73,6 +75,29 @@ Partial Public Class fAttaches
         txtUpload21.AccessibleDescription = txtUpload21.Text
 
 
+        ' Tag keeps the accepted state as stored. It is set before Checked: a box that has the focus
+        ' is put back to its Tag when it changes, so it then takes the stored value too.
+        chkAccept1.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone1"))
+        chkAccept2.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone2"))
+        chkAccept3.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone3"))
+        chkAccept4.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone4"))
+        chkAccept5.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone5"))
+        chkAccept6.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone6"))
+        chkAccept7.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone7"))
+        chkAccept8.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone8"))
+        chkAccept9.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone9"))
+        chkAccept10.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone10"))
+        chkAccept11.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone11"))
+        chkAccept12.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone12"))
+        chkAccept13.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone13"))
+        chkAccept14.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone14"))
+        chkAccept15.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone15"))
+        chkAccept16.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone16"))
+        chkAccept17.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone17"))
+        chkAccept18.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone18"))
+        chkAccept19.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone19"))
+        chkAccept20.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone20"))
+        chkAccept21.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone21"))
         ' The stored value is converted implicitly to Boolean, so it must hold something
         ' convertible, such as True, False or "True". After a slot is accepted, its file can no
         ' longer be browsed or cleared. The buttons are set from the checkbox right after it is
@@ -140,31 +165,31 @@ Partial Public Class fAttaches
         chkAccept21.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone21"))
         btnClear21.Enabled = Not chkAccept21.Checked
         btnBrowse21.Enabled = Not chkAccept21.Checked
-        ' Tag keeps the accepted state as loaded. This must run after every chkAccept has been
-        ' set; otherwise Tag would hold the designer default instead of the record's value.
-        chkAccept1.Tag = chkAccept1.Checked
-        chkAccept2.Tag = chkAccept2.Checked
-        chkAccept3.Tag = chkAccept3.Checked
-        chkAccept4.Tag = chkAccept4.Checked
-        chkAccept5.Tag = chkAccept5.Checked
-        chkAccept6.Tag = chkAccept6.Checked
-        chkAccept7.Tag = chkAccept7.Checked
-        chkAccept8.Tag = chkAccept8.Checked
-        chkAccept9.Tag = chkAccept9.Checked
-        chkAccept10.Tag = chkAccept10.Checked
-        chkAccept11.Tag = chkAccept11.Checked
-        chkAccept12.Tag = chkAccept12.Checked
-        chkAccept13.Tag = chkAccept13.Checked
-        chkAccept14.Tag = chkAccept14.Checked
-        chkAccept15.Tag = chkAccept15.Checked
-        chkAccept16.Tag = chkAccept16.Checked
-        chkAccept17.Tag = chkAccept17.Checked
-        chkAccept18.Tag = chkAccept18.Checked
-        chkAccept19.Tag = chkAccept19.Checked
-        chkAccept20.Tag = chkAccept20.Checked
-        chkAccept21.Tag = chkAccept21.Checked
         ' These checkboxes are the required flags, not the accepted flags. Slot n reads
         ' "uploadRequiren", the same implicit Boolean conversion as above.
+        ' Tag keeps the required state as stored, so it can be compared with Checked later. It is
+        ' set before Checked, for the same reason as the chkAccept Tags.
+        CheckBox1.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire1"))
+        CheckBox2.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire2"))
+        CheckBox3.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire3"))
+        CheckBox4.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire4"))
+        CheckBox5.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire5"))
+        CheckBox6.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire6"))
+        CheckBox7.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire7"))
+        CheckBox8.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire8"))
+        CheckBox9.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire9"))
+        CheckBox10.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire10"))
+        CheckBox11.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire11"))
+        CheckBox12.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire12"))
+        CheckBox13.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire13"))
+        CheckBox14.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire14"))
+        CheckBox15.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire15"))
+        CheckBox16.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire16"))
+        CheckBox17.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire17"))
+        CheckBox18.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire18"))
+        CheckBox19.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire19"))
+        CheckBox20.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire20"))
+        CheckBox21.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire21"))
         CheckBox1.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire1"))
         CheckBox2.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire2"))
         CheckBox3.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire3"))
@@ -186,29 +211,6 @@ Partial Public Class fAttaches
         CheckBox19.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire19"))
         CheckBox20.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire20"))
         CheckBox21.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadRequire21"))
-        ' Tag keeps the required state as loaded, so it can be compared with Checked later. This
-        ' must come after the assignments above, for the same reason as the chkAccept Tags.
-        CheckBox1.Tag = CheckBox1.Checked
-        CheckBox2.Tag = CheckBox2.Checked
-        CheckBox3.Tag = CheckBox3.Checked
-        CheckBox4.Tag = CheckBox4.Checked
-        CheckBox5.Tag = CheckBox5.Checked
-        CheckBox6.Tag = CheckBox6.Checked
-        CheckBox7.Tag = CheckBox7.Checked
-        CheckBox8.Tag = CheckBox8.Checked
-        CheckBox9.Tag = CheckBox9.Checked
-        CheckBox10.Tag = CheckBox10.Checked
-        CheckBox11.Tag = CheckBox11.Checked
-        CheckBox12.Tag = CheckBox12.Checked
-        CheckBox13.Tag = CheckBox13.Checked
-        CheckBox14.Tag = CheckBox14.Checked
-        CheckBox15.Tag = CheckBox15.Checked
-        CheckBox16.Tag = CheckBox16.Checked
-        CheckBox17.Tag = CheckBox17.Checked
-        CheckBox18.Tag = CheckBox18.Checked
-        CheckBox19.Tag = CheckBox19.Checked
-        CheckBox20.Tag = CheckBox20.Checked
-        CheckBox21.Tag = CheckBox21.Checked
     End Sub
 
 End Class

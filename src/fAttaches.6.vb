@@ -13,7 +13,7 @@ Partial Public Class fAttaches
 
         ' A fresh dictionary on each click keeps Add from throwing on keys left over from an
         ' earlier save.
-        registerMap = New Dictionary(Of String, Object)
+        Dim registerMap As New Dictionary(Of String, Object)
         ' Names are written to the record before any upload, so the record can list a file whose
         ' upload later fails.
         registerMap.Add("upload1", MF.GetFileName(txtUpload1.Text))

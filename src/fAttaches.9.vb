@@ -14,7 +14,7 @@ Partial Public Class fAttaches
                 ' When _update is False, only the stored file is removed and the record fields
                 ' stay as they are.
                 If _update = True Then
-                    registerMap = New Dictionary(Of String, Object)
+                    Dim registerMap As New Dictionary(Of String, Object)
                     registerMap.Add(_upload, "")
                     registerMap.Add(_u, False)
                     registerMap.Add("new", True)
@@ -25,8 +25,10 @@ Partial Public Class fAttaches
 
             End If
         Catch exeption As Exception
+            MsgBox("Интернэт холболтоо шалгана уу")
+            Return False
         End Try
-        ' Returns True whether the delete succeeded, failed or threw.
+        ' Returns True whether the delete succeeded or failed; False only when it threw.
         Return True
     End Function
 
@@ -40,7 +42,7 @@ Partial Public Class fAttaches
                     ' rebuild the object name.
                     _txt.Text = GetFileName(_txt.Text)
                     Try
-                        registerMap = New Dictionary(Of String, Object)
+                        Dim registerMap As New Dictionary(Of String, Object)
                         registerMap.Add(_upload, GetFileName(_txt.Text))
                         ' An empty _u sets only the file-name field, with no attached flag.
                         If _u <> "" Then
@@ -50,7 +52,8 @@ Partial Public Class fAttaches
                         registerMap.Add("new", True)
                         Await FS.db.Collection(FS.col).Document(FS.studentDoc.Id).UpdateAsync(registerMap)
                     Catch ex As Exception
-
+                        MsgBox("Мэдээлэл хадгалахад алдаа гарлаа. Дахин оролдоно уу")
+                        Exit Sub
                     End Try
                     MsgBox("Амжилттай хуулагдлаа.")
                 Else
@@ -59,7 +62,7 @@ Partial Public Class fAttaches
 
             End If
         Catch exeption As Exception
-
+            MsgBox("Файл хуулахад алдаа гарлаа.")
         End Try
     End Sub
 End Class

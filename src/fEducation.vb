@@ -18,7 +18,8 @@ Public Class fEducation
         ' control updates to showChanges.
         FCL = colRef.Listen(Sub(snapshot)
                                 If snapshot.Exists = False Then
-                                    fLogin.Close()
+                                    Me.Invoke(Sub() fLogin.Close())
+                                    Return
                                 End If
 
                                 registerMap = snapshot.ToDictionary()
@@ -49,9 +50,11 @@ Public Class fEducation
         Try
             If registerMap.Keys.Contains("name") = False Then
                 fLogin.Close()
+                Return
             End If
         Catch ex As Exception
             fLogin.Close()
+            Return
         End Try
 
         ' This works because a Dictionary enumerates Keys and Values in the same order.
@@ -61,9 +64,10 @@ Public Class fEducation
         txtLevel.Text = registerMap.Values(registerMap.Keys.ToList.IndexOf("level"))
         txtNote.Text = MF.GetMapValue(registerMap, "note")
 
+        ' Tag keeps the stored value so that user clicks can be undone. It is set first, so a box
+        ' that still has the focus takes the new value.
+        chkAccept0.Tag = MF.GetMapValue(registerMap, "requireEdu")
         chkAccept0.Checked = MF.GetMapValue(registerMap, "requireEdu")
-        ' Tag keeps the stored value so that user clicks can be undone.
-        chkAccept0.Tag = chkAccept0.Checked
 
         MF.SetListViewData(lvEducation, registerMap.Values(registerMap.Keys.ToList.IndexOf("education")), 7)
     End Sub
@@ -101,8 +105,8 @@ Public Class fEducation
     Private Async Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Me.UseWaitCursor = True
         ' UpdateAsync writes only these fields, so note and requireEdu in the store stay
-        ' untouched.
-        registerMap = New Dictionary(Of String, Object)
+        ' untouched. The map is this click's own: the form's registerMap stays the listener's.
+        Dim registerMap As New Dictionary(Of String, Object)
 
         registerMap.Add("school", txtSchool.Text)
         registerMap.Add("profession", txtProfession.Text)
@@ -131,7 +135,12 @@ Public Class fEducation
 
         ' The registry is read once per form instance, and later checks reuse that snapshot.
         If loadedDiplom = False Then
-            diplomQuery = Await FS.db.Collection("diplom").GetSnapshotAsync()
+            Try
+                diplomQuery = Await FS.db.Collection("diplom").GetSnapshotAsync()
+            Catch ex As Exception
+                MsgBox("Интернэт холболтоо шалгана уу")
+                Exit Sub
+            End Try
         End If
         loadedDiplom = True
 

@@ -15,7 +15,8 @@ Public Class fExperience
         ' showChanges, which marshals onto the form's thread.
         FCL = colRef.Listen(Sub(snapshot)
                                 If Not snapshot.Exists Then
-                                    fLogin.Close()
+                                    Me.Invoke(Sub() fLogin.Close())
+                                    Return
                                 End If
                                 registerMap = snapshot.ToDictionary
                                 Call showChanges()
@@ -40,16 +41,18 @@ Public Class fExperience
         Try
             If Not registerMap.Keys.Contains("name") Then
                 fLogin.Close()
+                Return
             End If
         Catch ex As Exception
             fLogin.Close()
+            Return
         End Try
         txtOrganization.Text = registerMap.Values(registerMap.Keys.ToList.IndexOf("organization"))
         txtPosition.Text = registerMap.Values(registerMap.Keys.ToList.IndexOf("position"))
         txtDate.Text = registerMap.Values(registerMap.Keys.ToList.IndexOf("workDate"))
         txtNote.Text = GetMapValue(registerMap, "note")
+        chkAccept0.Tag = GetMapValue(registerMap, "requireExp")
         chkAccept0.Checked = GetMapValue(registerMap, "requireExp")
-        chkAccept0.Tag = chkAccept0.Checked
         SetListViewData(lvExperience, registerMap.Values(registerMap.Keys.ToList.IndexOf("experience")), 5)
     End Sub
     Private Sub chkAccept0_CheckedChanged(sender As Object, e As EventArgs) Handles chkAccept0.CheckedChanged
@@ -82,7 +85,7 @@ Public Class fExperience
         UseWaitCursor = True
         ' UpdateAsync writes only these keys, so the note and requireExp fields in the document
         ' stay as they are.
-        registerMap = New Dictionary(Of String, Object)
+        Dim registerMap As New Dictionary(Of String, Object)
         registerMap.Add("organization", txtOrganization.Text)
         registerMap.Add("position", txtPosition.Text)
         registerMap.Add("workDate", txtDate.Text)

@@ -15,7 +15,8 @@ Public Class fGeneral
         FCL = colRef.Listen(Sub(snapshot)
 
                                 If Not snapshot.Exists Then
-                                    fLogin.Close()
+                                    Me.Invoke(Sub() fLogin.Close())
+                                    Return
                                 End If
 
                                 registerMap = snapshot.ToDictionary
@@ -51,9 +52,11 @@ Public Class fGeneral
         Try
             If Not registerMap.Keys.Contains("name") Then
                 fLogin.Close()
+                Return
             End If
         Catch ex As Exception
             fLogin.Close()
+            Return
         End Try
 
         txtUsername.Text = GetMapValue(registerMap, "username")
@@ -80,10 +83,10 @@ Public Class fGeneral
 
         fStudent.lblInfo.Text = txtName.Text & " " & txtFamily.Text & " (" & txtPhone.Text & ", " & txtRegister.Text & ")"
 
+        chkAccept0.Tag = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone0"))
         chkAccept0.Checked = registerMap.Values(registerMap.Keys.ToList.IndexOf("uploadDone0"))
         btnClear0.Enabled = Not chkAccept0.Checked
         btnBrowse0.Enabled = Not chkAccept0.Checked
-        chkAccept0.Tag = chkAccept0.Checked
 
         If picImage.AccessibleName <> registerMap.Values(registerMap.Keys.ToList.IndexOf("image")) Then
             picImage.Image = Nothing
@@ -148,7 +151,7 @@ Public Class fGeneral
         End If
 
         Me.UseWaitCursor = True
-        registerMap = New Dictionary(Of String, Object)
+        Dim registerMap As New Dictionary(Of String, Object)
         registerMap.Add("family", txtFamily.Text)
         registerMap.Add("name", txtName.Text)
         registerMap.Add("register", txtRegister.Text.ToUpper)
@@ -179,12 +182,14 @@ Public Class fGeneral
             picImage.AccessibleName = GetFileName(picImage.AccessibleName)
 
             Try
-                registerMap = New Dictionary(Of String, Object)
+                Dim registerMap As New Dictionary(Of String, Object)
                 registerMap.Add("image", GetFileName(picImage.AccessibleName))
                 registerMap.Add("u0", True)
                 registerMap.Add("new", True)
                 Await db.Collection(col).Document(studentDoc.Id).UpdateAsync(registerMap)
             Catch ex As Exception
+                MsgBox("Мэдээлэл хадгалахад алдаа гарлаа. Дахин оролдоно уу")
+                Return
             End Try
 
             MsgBox("Зураг хуулагдлаа.")
@@ -205,7 +210,7 @@ Public Class fGeneral
             If Await SF.DeleteAsync(SF.bucket, "student_" & studentDoc.Id & GetFileName(picImage.AccessibleName)) Then
                 If _update Then
 
-                    registerMap = New Dictionary(Of String, Object)
+                    Dim registerMap As New Dictionary(Of String, Object)
                     registerMap.Add("image", "")
                     registerMap.Add("u0", False)
                     registerMap.Add("new", True)
@@ -219,6 +224,8 @@ Public Class fGeneral
             End If
             Return True
         Catch ex As Exception
+            MsgBox("Интернэт холболтоо шалгана уу")
+            Return False
         End Try
 
         Return True

@@ -99,10 +99,10 @@ Public Class fRegister
                 MsgBox("Энэ нэвтрэх нэрээр өөр хэрэглэгч бүртгүүлсэн байна.")
                 count = count + 1
             Else
-                fLogin.txtUsername.Text = txtUsername.Text
-                fLogin.txtPassword.Text = txtPassword1.Text
                 Dim registered As Boolean = Await CreateStudent(FS.trainingSS(cmbTrainings.SelectedIndex).ToDictionary, cmbTrainings.AutoCompleteCustomSource(cmbTrainings.SelectedIndex))
                 If registered Then
+                    fLogin.txtUsername.Text = txtUsername.Text
+                    fLogin.txtPassword.Text = txtPassword1.Text
                     MsgBox("Таны мэдээлэл амжилттай бүртгэгдлээ. Та регистрийн дугаар болон бүртгүүлсэн кодоороо нэвтрэн орно уу.")
                     Me.Hide()
                     fLogin.Show()
@@ -146,7 +146,7 @@ Public Class fRegister
         registerMap.Add("facebook", txtFacebook.Text)
         registerMap.Add("facebookNote", txtFacebookNote.Text)
         registerMap.Add("code", txtCode.Text)
-        registerMap.Add("date", Now.Year & Now.Month.ToString("00") & Now.Day.ToString("00") & Now.Hour.ToString("00") & Now.Minute.ToString("00") & Now.Second.ToString("00") & Now.Millisecond.ToString("000"))
+        registerMap.Add("date", Now.ToString("yyyyMMddHHmmssfff", Globalization.CultureInfo.InvariantCulture))
         registerMap.Add("full", False)
         registerMap.Add("exam", False)
         registerMap.Add("school", "")
@@ -228,7 +228,12 @@ Public Class fRegister
         registerMap.Add("uploadRequire20", MF.GetMapValue(_trainingMap, "require20"))
         registerMap.Add("uploadRequire21", MF.GetMapValue(_trainingMap, "require21"))
 
-        Await FS.db.Collection("register").Document.SetAsync(registerMap)
+        Try
+            Await FS.db.Collection("register").Document.SetAsync(registerMap)
+        Catch ex As Exception
+            Me.UseWaitCursor = False
+            Return False
+        End Try
 
         Me.UseWaitCursor = False
         Return True

@@ -316,7 +316,10 @@ Public Class fTraining
         End If
         CheckExam(lvData3.SelectedItems.Item(0).SubItems(7).Text, 2)
     End Sub
-    Private Sub CheckExam(_id As String, _type As Integer)
+    Private Async Sub CheckExam(_id As String, _type As Integer)
+        ' Maps of its own: a training snapshot that arrives while the code is asked redraws the
+        ' lists, and GetExam fills the form's maps.
+        Dim examMap, resultMap As Dictionary(Of String, Object)
         If CheckApp(0, "") = False Then
             Exit Sub
         End If
@@ -344,12 +347,17 @@ Public Class fTraining
                         Dim codeInput As String = cCode.GetInputCode 'code oruulah
                         If codeInput = resultMap.Values(resultMap.Keys.ToList.IndexOf("code")).ToString Then
                             examMap = examMap.Values(examMap.Keys.ToList.IndexOf("examTry" & _type))
-                            If examMap.ContainsKey(FS.studentDoc.Id) Then
+                            If examMap IsNot Nothing AndAlso examMap.ContainsKey(FS.studentDoc.Id) Then
                                 If examMap.Values(examMap.Keys.ToList.IndexOf(FS.studentDoc.Id)) >= 3 Then
                                     MsgBox("Таны энэ шалгалтын нэвтрэх эрх дууссан байна.")
                                     Exit Sub
                                 End If
-                                FS.db.Collection("training").Document(_id).UpdateAsync("examTry" & _type & "." & FS.studentDoc.Id, Google.Cloud.Firestore.FieldValue.Increment(1))
+                                Try
+                                    Await FS.db.Collection("training").Document(_id).UpdateAsync("examTry" & _type & "." & FS.studentDoc.Id, Google.Cloud.Firestore.FieldValue.Increment(1))
+                                Catch ex As Exception
+                                    MsgBox("Интернэт холболтоо шалгана уу")
+                                    Exit Sub
+                                End Try
                             End If
                             StartExam(_id, _type)
                         ElseIf codeInput = "" Then
@@ -470,7 +478,7 @@ Public Class fTraining
             If CheckSkipApp(proc.MainWindowTitle) Then
                 Continue For
             End If
-            If proc.MainWindowTitle <> "" And proc.MainWindowTitle <> "VALNERIO Student" Then
+            If proc.MainWindowTitle <> "" And proc.MainWindowTitle <> "VALNERIO Student" And proc.MainWindowTitle <> "VALNERIO" Then
                 _msg = _msg & " - " & proc.MainWindowTitle & vbNewLine & vbNewLine
                 _count = _count + 1
             End If
@@ -496,7 +504,10 @@ Public Class fTraining
                 Continue For
             End If
             If proc.MainWindowTitle <> "" And proc.MainWindowTitle <> "VALNERIO Student" And proc.MainWindowTitle <> "VALNERIO" Then
-                proc.Kill()
+                Try
+                    proc.Kill()
+                Catch ex As Exception
+                End Try
             End If
         Next
     End Sub
@@ -602,7 +613,12 @@ Public Class fTraining
         examMap.Add("id", FS.studentDoc.Id)
         examMap.Add("result", "эхэлсэн")
         examMap.Add("time", 0)
-        Await FS.db.Collection("training").Document(_id).UpdateAsync("examResult" & _type & "." & FS.studentDoc.Id, examMap)
+        Try
+            Await FS.db.Collection("training").Document(_id).UpdateAsync("examResult" & _type & "." & FS.studentDoc.Id, examMap)
+        Catch ex As Exception
+            MsgBox("Интернэт холболтоо шалгана уу")
+            Exit Sub
+        End Try
         cTest.ShowDialog()
     End Sub
 End Class

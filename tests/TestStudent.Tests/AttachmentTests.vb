@@ -19,9 +19,8 @@ Public Class AttachmentTests
         Ui.Run(Sub()
                    Dim f = Page()
                    Assert.Equal("unemleh.jpg", f.txtUpload2.Text)
-                   ' CheckBox1 is left out: in the test it holds the focus while loading, and
-                   ' CheckBox1_CheckedChanged puts a focused box back to its Tag (the program shows it).
-                   Assert.True(f.chkAccept1.Checked AndAlso f.chkAccept2.Checked AndAlso f.CheckBox2.Checked)
+                   ' CheckBox1 holds the focus while loading, and a focused box is put back to its Tag.
+                   Assert.True(f.chkAccept1.Checked AndAlso f.chkAccept2.Checked AndAlso f.CheckBox1.Checked AndAlso f.CheckBox2.Checked)
                    Assert.False(f.btnBrowse2.Enabled OrElse f.btnClear2.Enabled)
                    Assert.Equal("", f.txtUpload3.Text)
                    Assert.False(f.chkAccept3.Checked OrElse f.CheckBox3.Checked)

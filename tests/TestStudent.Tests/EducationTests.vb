@@ -90,6 +90,13 @@ Public Class EducationTests
                    Forms.fStudent.btn4.PerformClick()
                    Pump(Function() f.lvExperience.Items.Count = 2)
                    Assert.Equal("1|Дархан Констракшн ХХК|Инженер|2019-08-01|2021-12-31|Шилжсэн", Rows(f.lvExperience)(0))
+                   ' A stored row has the cells of a row that the dialog adds, no more.
+                   Assert.Equal(6, f.lvExperience.Items(0).SubItems.Count)
+                   ' The confirmed box, clicked (so it has the focus), still follows the record.
+                   f.chkAccept0.Focus()
+                   Assert.True(f.chkAccept0.Focused AndAlso f.chkAccept0.Checked)
+                   FS.db.Collection("student").Document("student1").UpdateAsync("requireExp", False)
+                   Pump(Function() Not f.chkAccept0.Checked)
 
                    Answer(Sub()
                               c.txtName.Text = "Эрдэнэт Үйлдвэр" : c.txtPosition.Text = "Зөвлөх"

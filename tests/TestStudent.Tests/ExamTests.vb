@@ -124,11 +124,17 @@ Public Class ExamTests
                    Assert.Equal(Res.Attach2.Size, t.picAttach.Image.Size)
                    Click(t.picAttach)
 
-                   Reply = Function(text) DialogResult.No
+                   ' The box takes the focus from the window while it asks, as on Windows.
+                   Reply = Function(text)
+                               Click(t, "OnDeactivate")
+                               Return DialogResult.No
+                           End Function
                    t.Close()
+                   Click(t, "OnActivated")
                    Assert.StartsWith("Цонхыг хааснаар", Messages.Single)
                    Assert.True(t.Visible)
                    Assert.False(t.finsished)
+                   Assert.True(t.tmrCheck.Enabled)
 
                    Click(t, "OnDeactivate")
                    Assert.True(t.lblWarning.Visible)

@@ -17,6 +17,10 @@ Public Class LoginTests
                    LogIn("saraa01", "secret2")
                    Assert.Equal("register", FS.col)
                    Assert.Equal("register1", FS.studentDoc.Id)
+                   ' Approved, the record leaves the register collection: the program closes.
+                   Dim main = Forms.fLogin
+                   FS.db.Collection("register").Document("register1").DeleteAsync()
+                   Pump(Function() main.IsDisposed)
                End Sub)
     End Sub
 

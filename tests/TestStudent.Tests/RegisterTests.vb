@@ -80,6 +80,16 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
+    Sub FailedSaveShowsItsMessageAndKeepsTheForm()
+        Ui.Run(Sub()
+                   Dim f = OpenRegister()
+                   FillGoodForm(f)
+                   Offline(Sub() Assert.Equal("Бүртгэл амжилтгүй боллоо. Дахин оролдоно уу", Register(f)))
+                   Assert.True(f.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub ClosedRegistrationShowsItsMessageAndCloses()
         Ui.Run(Sub()
                    FS.db.Collection("admin").Document("phone").UpdateAsync("available", False).Wait()

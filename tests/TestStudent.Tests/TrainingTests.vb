@@ -104,28 +104,47 @@ Public Class TrainingTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Answers the code dialog with code() once ready() holds and, when the exam window has loaded
+    ''' its questions, runs opened and closes the window.
+    ''' </summary>
+    Private Shared Sub AnswerExam(code As Func(Of String), opened As Action, Optional ready As Func(Of Boolean) = Nothing)
+        OnDialog = Function(f)
+                       If f Is Forms.cCode AndAlso (ready Is Nothing OrElse ready()) Then
+                           Forms.cCode.txtCode.Text = code()
+                           Forms.cCode.btnOk.PerformClick()
+                       ElseIf f Is Forms.cTest AndAlso Not Forms.cTest.closeAble AndAlso Not Forms.cTest.lblProcessing.Visible Then
+                           opened()
+                           ' Closing it: after leaving the window once, closing finishes without asking.
+                           Forms.cTest.closeAble = True
+                           GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
+                           ' (Outside this dialog-answering tick: closing inside it broke Mono's X connection.)
+                           f.BeginInvoke(Sub() f.Close())
+                       End If
+                       Return True
+                   End Function
+    End Sub
+
     <Fact>
     Sub ExamChecksTheCodeCountsTriesAndOpensTheQuestions()
         Ui.Run(Sub()
                    LogIn("bold01", "secret1")
-                   Dim t = Forms.fTraining, code = "0000", questions = -1, started As Object = Nothing
-                   OnDialog = Function(f)
-                                  If f Is Forms.cCode Then
-                                      Forms.cCode.txtCode.Text = code
-                                      Forms.cCode.btnOk.PerformClick()
-                                  ElseIf f Is Forms.cTest AndAlso questions = -1 AndAlso Not Forms.cTest.lblProcessing.Visible Then
-                                      ' Every drawn question (3 for training2) loaded from the "test" records.
-                                      questions = Forms.cTest.testMapList.Where(Function(q) CStr(q("text0")) <> "").Count
-                                      If Forms.cTest.testList.Count <> questions Then questions = -2
-                                      started = CType(CType(Doc("training", "training2")("examResult1"), Map)("student1"), Map)("result")
-                                      ' Closing it: after leaving the window once, closing finishes without asking.
-                                      Forms.cTest.closeAble = True
-                                      GetType(Form).GetMethod("OnDeactivate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
-                                      ' (Outside this dialog-answering tick: closing inside it broke Mono's X connection.)
-                                      f.BeginInvoke(Sub() f.Close())
-                                  End If
-                                  Return True
-                              End Function
+                   Dim t = Forms.fTraining, code = "0000", questions = -1, started As Object = Nothing, repeatOpened = False
+                   AnswerExam(Function() code,
+                              Sub()
+                                  ' Every drawn question (3 for training2) loaded from the "test" records.
+                                  questions = Forms.cTest.testMapList.Where(Function(q) CStr(q("text0")) <> "").Count
+                                  If Forms.cTest.testList.Count <> questions Then questions = -2
+                                  started = CType(CType(Doc("training", "training2")("examResult1"), Map)("student1"), Map)("result")
+                              End Sub,
+                              Function()
+                                  ' While the right code is asked, the repeat exam is opened to the student: the
+                                  ' lists show it before the code is entered.
+                                  If code <> "1234" OrElse Row(t.lvData3, "training2").SubItems(5).Text <> "" Then Return True
+                                  If Not repeatOpened Then Write("training2", "examCode2", New List(Of Object) From {New Map From {{"id", "student1"}, {"code", "5678"}}})
+                                  repeatOpened = True
+                                  Return False
+                              End Function)
                    Pick(t.lvData3, "training2")
                    t.btnExam.PerformClick()
                    Assert.Equal({"Таны оруулсан код буруу байна."}, Messages)
@@ -150,6 +169,24 @@ Public Class TrainingTests
                    t.btnExam.PerformClick()
                    Assert.Equal(Enumerable.Repeat("Таны оруулсан код буруу байна.", 2), Messages)
                    Pump(Function() main.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ExamWithNoTriesCountedYetOpensOnceItsStartIsSaved()
+        Ui.Run(Sub()
+                   Dim training = Doc("training", "training2")
+                   training.Remove("examTry1")
+                   FS.db.Collection("training").Document("training2").SetAsync(training).Wait()
+                   LogIn("bold01", "secret1")
+                   Dim t = Forms.fTraining, opened = False
+                   AnswerExam(Function() "1234", Sub() opened = True)
+                   Pick(t.lvData3, "training2")
+                   Offline(Sub() t.btnExam.PerformClick())
+                   Assert.Equal({"Интернэт холболтоо шалгана уу"}, Messages)
+                   Assert.False(opened)
+                   t.btnExam.PerformClick()
+                   Pump(Function() opened AndAlso Not Forms.cTest.Visible)
                End Sub)
     End Sub
 

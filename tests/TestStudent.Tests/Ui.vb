@@ -109,6 +109,17 @@ Module Ui
         Loop
     End Sub
 
+    ''' <summary>Runs body while the data file can't be written, as when the network is down.</summary>
+    Sub Offline(body As Action)
+        File.Delete(Data)
+        Directory.CreateDirectory(Data)
+        Try
+            body()
+        Finally
+            Directory.Delete(Data)
+        End Try
+    End Sub
+
     ''' <summary>Reads a document of the data file as the program last wrote it.</summary>
     Function Doc(collection As String, id As String) As Dictionary(Of String, Object)
         Return FS.db.Collection(collection).Document(id).GetSnapshotAsync().Result.ToDictionary()
