@@ -227,8 +227,6 @@ Public Class fGeneral
             MsgBox("Интернэт холболтоо шалгана уу")
             Return False
         End Try
-
-        Return True
     End Function
 
     Private Async Sub fileUpload_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles fileUpload.FileOk
