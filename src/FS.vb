@@ -10,7 +10,7 @@ Imports Grpc.Core
 
 Module FS
     Public db As FirestoreDb
-    Public codeQuary, registerQuary As QuerySnapshot
+    Public codeQuery, registerQuery As QuerySnapshot
     Public phoneDoc, studentDoc As DocumentSnapshot
     Public json As String = If(fLogin.mainAccount, "<SERVICE_ACCOUNT_JSON>", IO.File.ReadAllText(Environment.GetEnvironmentVariable("TESTSTUDENT_CREDENTIALS")))
     Public prID As String = If(fLogin.mainAccount, "<PROJECT_ID>", "teststudent-development")
@@ -35,9 +35,9 @@ Module FS
 
     Public phoneMap As New Dictionary(Of String, Object)
     Async Function CheckCode(_name As String, _password As String) As Task(Of Boolean)
-        codeQuary = Await db.Collection("register").WhereEqualTo("phone", _name).WhereEqualTo("code", _password).GetSnapshotAsync
-        If codeQuary.Count = 1 Then
-            Await db.Collection("register").Document(codeQuary.Documents(0).Id).DeleteAsync()
+        codeQuery = Await db.Collection("register").WhereEqualTo("phone", _name).WhereEqualTo("code", _password).GetSnapshotAsync
+        If codeQuery.Count = 1 Then
+            Await db.Collection("register").Document(codeQuery.Documents(0).Id).DeleteAsync()
             Return True
         Else
             Return False
@@ -46,19 +46,19 @@ Module FS
     End Function
 
     Async Function CheckRegisterContains(_register As String) As Task(Of Boolean)
-        registerQuary = Await db.Collection("student").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        If registerQuary.Count > 0 Then
+        registerQuery = Await db.Collection("student").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        If registerQuery.Count > 0 Then
             Return True
         End If
 
-        registerQuary = Await db.Collection("draft").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        If registerQuary.Count > 0 Then
+        registerQuery = Await db.Collection("draft").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        If registerQuery.Count > 0 Then
             Return True
         End If
 
 
-        registerQuary = Await db.Collection("register").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        If registerQuary.Count > 0 Then
+        registerQuery = Await db.Collection("register").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        If registerQuery.Count > 0 Then
             Return True
         End If
 
@@ -66,18 +66,18 @@ Module FS
     End Function
 
     Async Sub CheckRegisterContainsId(_register As String)
-        registerQuary = Await db.Collection("student").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        For Each doc In registerQuary
+        registerQuery = Await db.Collection("student").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        For Each doc In registerQuery
             MsgBox("student " & doc.Id)
         Next
 
-        registerQuary = Await db.Collection("draft").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        For Each doc In registerQuary
+        registerQuery = Await db.Collection("draft").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        For Each doc In registerQuery
             MsgBox("draft " & doc.Id)
         Next
 
-        registerQuary = Await db.Collection("register").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
-        For Each doc In registerQuary
+        registerQuery = Await db.Collection("register").WhereEqualTo("register", _register.ToUpper).GetSnapshotAsync
+        For Each doc In registerQuery
             MsgBox("register " & doc.Id)
         Next
     End Sub

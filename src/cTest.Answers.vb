@@ -4,11 +4,11 @@ Partial Public Class cTest
     Inherits System.Windows.Forms.Form
 
     Private Sub SetEnabled()
-        rbAnswer1.Enabled = Not finsished
-        rbAnswer2.Enabled = Not finsished
-        rbAnswer3.Enabled = Not finsished
+        rbAnswer1.Enabled = Not finished
+        rbAnswer2.Enabled = Not finished
+        rbAnswer3.Enabled = Not finished
 
-        If finsished Then
+        If finished Then
             picRight.Visible = True
             ' The stored "right" value ("1", "2" or "3") picks which radio button the
             ' correct-answer marker sits 5 px below. Values is read at the position of "right" in
@@ -29,19 +29,19 @@ Partial Public Class cTest
     Private Sub lblAnswer1_Click(sender As Object, e As EventArgs) Handles lblAnswer1.Click, picAnswer1.Click
         ' Clicking an answer's label or picture selects that answer only until the test is
         ' finished.
-        If Not finsished Then
+        If Not finished Then
             rbAnswer1.Checked = True
         End If
     End Sub
 
     Private Sub lblAnswer2_Click(sender As Object, e As EventArgs) Handles lblAnswer2.Click, picAnswer2.Click
-        If Not finsished Then
+        If Not finished Then
             rbAnswer2.Checked = True
         End If
     End Sub
 
     Private Sub lblAnswer3_Click(sender As Object, e As EventArgs) Handles lblAnswer3.Click, picAnswer3.Click
-        If Not finsished Then
+        If Not finished Then
             rbAnswer3.Checked = True
         End If
     End Sub

@@ -38,10 +38,10 @@ Partial Public Class cTest
     End Sub
 
     Private Sub cTest_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        If finsished = False Then
+        If finished = False Then
             Me.Text = "Та дахин өөр зүйл хийвэл програм автоматаар дуусах бөгөөд таны одоогийн хариулсан байдлаар шалгалтыг дуусгах болно."
         End If
-        If finsished = False Then lblWarning.Visible = True
+        If finished = False Then lblWarning.Visible = True
         ' The first departure only shows the warning; the second calls FinishTest.
         deactiveCount += 1
         If deactiveCount > 1 Then

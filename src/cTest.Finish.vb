@@ -4,10 +4,10 @@ Partial Public Class cTest
     Private Async Sub FinishTest()
         ' Runs once: the flag is set before the first Await, so a timer or button firing again
         ' during the upload exits here.
-        If finsished Then
+        If finished Then
             Exit Sub
         Else
-            finsished = True
+            finished = True
         End If
         finishMap = New Dictionary(Of String, Object)
         finishMap.Add("start", start)

@@ -45,7 +45,7 @@ Partial Public Class cTest
     ''' This single line declares three fields; the two Booleans start as False and the string
     ''' starts as Nothing.
     ''' </summary>
-    Public test As String, finsished As Boolean, closeAble As Boolean
+    Public test As String, finished As Boolean, closeAble As Boolean
     ''' <summary>
     ''' This map is Private and stays Nothing until it is assigned; the three counters below are
     ''' Private too and start at 0.

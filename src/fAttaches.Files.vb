@@ -24,7 +24,7 @@ Partial Public Class fAttaches
             Else
 
             End If
-        Catch exeption As Exception
+        Catch ex As Exception
             MsgBox("Интернэт холболтоо шалгана уу")
             Return False
         End Try
@@ -61,7 +61,7 @@ Partial Public Class fAttaches
                 End If
 
             End If
-        Catch exeption As Exception
+        Catch ex As Exception
             MsgBox("Файл хуулахад алдаа гарлаа.")
         End Try
     End Sub

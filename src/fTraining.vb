@@ -89,7 +89,7 @@ Public Class fTraining
     End Sub
     Private Sub SetRow1(_lv As ListView, _index As Integer, _i As Integer)
         _lv.Items.Item(_index).SubItems(1).Text = maps.Values(maps.Keys.ToList.IndexOf("name"))
-        _lv.Items.Item(_index).SubItems(2).Text = GetGategoryName(maps.Values(maps.Keys.ToList.IndexOf("category")))
+        _lv.Items.Item(_index).SubItems(2).Text = GetCategoryName(maps.Values(maps.Keys.ToList.IndexOf("category")))
         _lv.Items.Item(_index).SubItems(3).Text = GetMapValue(maps, "start")
         _lv.Items.Item(_index).SubItems(4).Text = GetMapValue(maps, "finish")
         _lv.Items.Item(_index).SubItems(5).Text = GetMapValue(maps, "type")
@@ -98,7 +98,7 @@ Public Class fTraining
     End Sub
     Private Sub SetRow3(_lv As ListView, _index As Integer, _i As Integer)
         _lv.Items.Item(_index).SubItems(1).Text = maps.Values(maps.Keys.ToList.IndexOf("name"))
-        _lv.Items.Item(_index).SubItems(2).Text = GetGategoryName(maps.Values(maps.Keys.ToList.IndexOf("category")))
+        _lv.Items.Item(_index).SubItems(2).Text = GetCategoryName(maps.Values(maps.Keys.ToList.IndexOf("category")))
         _lv.Items.Item(_index).SubItems(3).Text = GetExam(FS.trainingQuery(_i).Id, 1)
         _lv.Items.Item(_index).SubItems(4).Text = GetExamResult(FS.trainingQuery(_i).Id, 1)
         _lv.Items.Item(_index).SubItems(5).Text = GetExam(FS.trainingQuery(_i).Id, 2)
@@ -108,7 +108,7 @@ Public Class fTraining
     Private Sub AddRow1(_lv As ListView, _index As Integer)
         _lv.Items.Add(_lv.Items.Count + 1)
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(maps.Values(maps.Keys.ToList.IndexOf("name")))
-        _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetGategoryName(maps.Values(maps.Keys.ToList.IndexOf("category"))))
+        _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetCategoryName(maps.Values(maps.Keys.ToList.IndexOf("category"))))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetMapValue(maps, "start"))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetMapValue(maps, "finish"))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetMapValue(maps, "type"))
@@ -118,14 +118,14 @@ Public Class fTraining
     Private Sub AddRow3(_lv As ListView, _index As Integer)
         _lv.Items.Add(_lv.Items.Count + 1)
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(maps.Values(maps.Keys.ToList.IndexOf("name")))
-        _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetGategoryName(maps.Values(maps.Keys.ToList.IndexOf("category"))))
+        _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetCategoryName(maps.Values(maps.Keys.ToList.IndexOf("category"))))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetExam(FS.trainingQuery(_index).Id, 1))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetExamResult(FS.trainingQuery(_index).Id, 1))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetExam(FS.trainingQuery(_index).Id, 2))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(GetExamResult(FS.trainingQuery(_index).Id, 2))
         _lv.Items.Item(_lv.Items.Count - 1).SubItems.Add(FS.trainingQuery(_index).Id)
     End Sub
-    Private Function GetGategoryName(_id As String) As String
+    Private Function GetCategoryName(_id As String) As String
         For i = 0 To FS.trainingTypesQuery.Count - 1
             If FS.trainingTypesQuery(i).Id = _id Then
                 Return (i + 1).ToString & ". " & FS.trainingTypesQuery(i).ToDictionary.Values(FS.trainingTypesQuery(i).ToDictionary.Keys.ToList.IndexOf("type"))
@@ -600,7 +600,7 @@ Public Class fTraining
         cTest.type = _type
         cTest.id = _id
         cTest.currentTest = 1
-        cTest.finsished = False
+        cTest.finished = False
         cTest.closeAble = False
         'save test info
         examMap.Add("start", cTest.start)

@@ -13,7 +13,7 @@ Public Class ExamTests
         t.time = If(seconds > 0, seconds, CInt(t.trainingDoc("time")) * 60)
         t.timeFull = t.time
         t.start = "2026-01-23  10:00:00" : t.test = "t1 t2 t3" : t.type = 1 : t.id = "training2"
-        t.currentTest = 1 : t.finsished = False : t.closeAble = False
+        t.currentTest = 1 : t.finished = False : t.closeAble = False
         For Each id In t.test.Split(" "c)
             t.testList.Add(id) : t.testStatusList.Add(0) : t.testAnswerList.Add("")
             t.testLocationList.Add(0) : t.testRandList.Add(0)
@@ -76,7 +76,7 @@ Public Class ExamTests
                    Reply = Function(text) DialogResult.No
                    Click(t.lblFinish)
                    Assert.Equal("Та шалгалтаа дуусгахдаа итгэлтэй байна уу?", Messages.Last)
-                   Assert.False(t.finsished)
+                   Assert.False(t.finished)
                    Reply = Function(text) DialogResult.Yes
                    Click(t.lblFinish)
                    Pump(Function() Messages.Count = 4)
@@ -102,7 +102,7 @@ Public Class ExamTests
                    Pump(Function() t.lblSecond.Text = "59", 3)
                    Assert.Equal({"00", "14"}, {t.lblHour.Text, t.lblMinute.Text})
                    t.time = 1
-                   Pump(Function() t.finsished, 4)
+                   Pump(Function() t.finished, 4)
                    Assert.Equal({"00", "00", "00"}, {t.lblHour.Text, t.lblMinute.Text, t.lblSecond.Text})
                    Pump(Function() Messages.Count = 2)
                    Dim r = Result()
@@ -133,16 +133,16 @@ Public Class ExamTests
                    Click(t, "OnActivated")
                    Assert.StartsWith("Цонхыг хааснаар", Messages.Single)
                    Assert.True(t.Visible)
-                   Assert.False(t.finsished)
+                   Assert.False(t.finished)
                    Assert.True(t.tmrCheck.Enabled)
 
                    Click(t, "OnDeactivate")
                    Assert.True(t.lblWarning.Visible)
-                   Assert.False(t.finsished)
+                   Assert.False(t.finished)
                    Click(t, "OnActivated")
                    Assert.False(t.lblWarning.Visible)
                    Click(t, "OnDeactivate")
-                   Assert.True(t.finsished)
+                   Assert.True(t.finished)
                    Pump(Function() Messages.Count = 3)
                    Assert.Equal("тэнцээгүй (0/3)", Result()("result"))
                End Sub)
