@@ -3,12 +3,12 @@ Public Class cEducation
         Me.Close()
     End Sub
 
-    Private Sub eTrainingType_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        ' 27 is the Escape key. KeyPreview lets the form see it before the focused control.
-        If e.KeyCode = 27 Then Me.Close()
+    Private Sub cEducation_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+        ' KeyPreview lets the form see Escape before the focused control.
+        If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
 
-    Private Sub cGroup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub cEducation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = fLogin.Icon
     End Sub
 

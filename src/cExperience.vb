@@ -7,13 +7,13 @@ Public Class cExperience
         Me.Close()
     End Sub
 
-    Private Sub eTrainingType_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub cExperience_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
 
-    Private Sub cGroup_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub cExperience_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.Icon = fLogin.Icon
     End Sub
 

@@ -278,7 +278,7 @@ Partial Public Class cTest
         Return True
     End Function
 
-    Private Async Sub tmrImage0_Tick(sender As Object, e As EventArgs) Handles tmrImage.Tick
+    Private Async Sub tmrImage_Tick(sender As Object, e As EventArgs) Handles tmrImage.Tick
         ' The timer is stopped first so the downloads run once per start and a tick cannot
         ' re-enter while they are awaited.
         tmrImage.Stop()

@@ -50,10 +50,7 @@ Partial Public Class fAttaches
         fileUpload.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this runs when any upload box is clicked, not when its text changes.
-    ''' </summary>
-    Private Sub txtUpload1_TextChanged(sender As Object, e As EventArgs) Handles txtUpload21.Click, txtUpload20.Click, txtUpload19.Click, txtUpload18.Click, txtUpload17.Click, txtUpload16.Click, _
+    Private Sub txtUpload1_Click(sender As Object, e As EventArgs) Handles txtUpload21.Click, txtUpload20.Click, txtUpload19.Click, txtUpload18.Click, txtUpload17.Click, txtUpload16.Click, _
         txtUpload15.Click, txtUpload14.Click, txtUpload13.Click, txtUpload12.Click, txtUpload11.Click, txtUpload10.Click, txtUpload9.Click, txtUpload8.Click, txtUpload7.Click, _
         txtUpload4.Click, txtUpload3.Click, txtUpload2.Click, txtUpload6.Click, txtUpload5.Click, txtUpload1.Click
         ' A backslash means the box holds a local path, and it then takes Label20's font. Any

@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class fAttaches
     Inherits System.Windows.Forms.Form
 
-    Private Async Function DeleteImage(_update As Boolean, _u As String, _upload As String, _txt As TextBox) As Task(Of Boolean)
+    Private Async Function DeleteFile(_update As Boolean, _flagKey As String, _nameKey As String, _txt As TextBox) As Task(Of Boolean)
 
         Dim deleted As Boolean
         Try
@@ -15,8 +15,8 @@ Partial Public Class fAttaches
                 ' stay as they are.
                 If _update = True Then
                     Dim registerMap As New Dictionary(Of String, Object)
-                    registerMap.Add(_upload, "")
-                    registerMap.Add(_u, False)
+                    registerMap.Add(_nameKey, "")
+                    registerMap.Add(_flagKey, False)
                     registerMap.Add("new", True)
                     Await FS.db.Collection(FS.col).Document(FS.studentDoc.Id).UpdateAsync(registerMap)
                 End If
@@ -32,21 +32,21 @@ Partial Public Class fAttaches
         Return True
     End Function
 
-    Private Async Sub UploadFile(_txt As TextBox, _u As String, _upload As String)
+    Private Async Sub UploadFile(_txt As TextBox, _flagKey As String, _nameKey As String)
         Try
             If File.Exists(_txt.Text) Then
 
                 Dim uploaded As Boolean = Await SF.UploadAsync(_txt.Text, "student_" + FS.studentDoc.Id + GetFileName(_txt.Text))
                 If uploaded = True Then
-                    ' From here on the box holds only the file name, which DeleteImage needs to
+                    ' From here on the box holds only the file name, which DeleteFile needs to
                     ' rebuild the object name.
                     _txt.Text = GetFileName(_txt.Text)
                     Try
                         Dim registerMap As New Dictionary(Of String, Object)
-                        registerMap.Add(_upload, GetFileName(_txt.Text))
-                        ' An empty _u sets only the file-name field, with no attached flag.
-                        If _u <> "" Then
-                            registerMap.Add(_u, True)
+                        registerMap.Add(_nameKey, GetFileName(_txt.Text))
+                        ' An empty _flagKey sets only the file-name field.
+                        If _flagKey <> "" Then
+                            registerMap.Add(_flagKey, True)
                         End If
 
                         registerMap.Add("new", True)

@@ -6,9 +6,9 @@ Partial Public Class fAttaches
     Public Sub LoadData()
         ' Stops a second listener being attached.
         If loaded Then Return
-        colRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
+        docRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
 
-        FCL = colRef.Listen(Sub(snapshot)
+        FCL = docRef.Listen(Sub(snapshot)
                                 If Not snapshot.Exists Then
                                     Invoke(Sub() fLogin.Close())
                                     Return

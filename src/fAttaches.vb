@@ -51,9 +51,5 @@ Partial Public Class fAttaches
     ''' they touch has to be reached through Invoke or BeginInvoke.
     ''' </summary>
     Dim FCL As FirestoreChangeListener
-    ''' <summary>
-    ''' Despite its name, this refers to a single document, not a collection. Reads, writes and
-    ''' listening all target that one document.
-    ''' </summary>
-    Dim colRef As DocumentReference
+    Dim docRef As DocumentReference
 End Class

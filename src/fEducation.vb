@@ -6,17 +6,17 @@ Public Class fEducation
     Dim loaded As Boolean
     Dim FCL As FirestoreChangeListener
 
-    Dim colRef As DocumentReference
+    Dim docRef As DocumentReference
 
     Public Sub LoadData()
         ' Only one listener is attached per form instance, however often LoadData is called.
         If loaded Then Exit Sub
 
-        colRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
+        docRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
 
         ' The callback runs off the UI thread, so it only stores the snapshot and hands the
         ' control updates to showChanges.
-        FCL = colRef.Listen(Sub(snapshot)
+        FCL = docRef.Listen(Sub(snapshot)
                                 If snapshot.Exists = False Then
                                     Me.Invoke(Sub() fLogin.Close())
                                     Return

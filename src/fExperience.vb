@@ -4,16 +4,16 @@ Public Class fExperience
     Private registerMap As Dictionary(Of String, Object)
     Private loaded As Boolean
     Dim FCL As FirestoreChangeListener
-    Dim colRef As Google.Cloud.Firestore.DocumentReference
+    Dim docRef As DocumentReference
     Public Sub LoadData()
         ' Guards against attaching a second listener to the same document.
         If loaded Then
             Exit Sub
         End If
-        colRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
+        docRef = FS.db.Collection(FS.col).Document(FS.studentDoc.Id)
         ' The snapshot callback can run off the UI thread, so controls are touched only through
         ' showChanges, which marshals onto the form's thread.
-        FCL = colRef.Listen(Sub(snapshot)
+        FCL = docRef.Listen(Sub(snapshot)
                                 If Not snapshot.Exists Then
                                     Me.Invoke(Sub() fLogin.Close())
                                     Return

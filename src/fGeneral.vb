@@ -4,15 +4,15 @@ Public Class fGeneral
     Dim registerMap As Dictionary(Of String, Object)
     Dim loaded As Boolean
     Private FCL As FirestoreChangeListener
-    Private colRef As DocumentReference
+    Private docRef As DocumentReference
     Public Sub LoadData()
         If loaded Then
             Return
         End If
 
-        colRef = db.Collection(col).Document(studentDoc.Id)
+        docRef = db.Collection(col).Document(studentDoc.Id)
 
-        FCL = colRef.Listen(Sub(snapshot)
+        FCL = docRef.Listen(Sub(snapshot)
 
                                 If Not snapshot.Exists Then
                                     Me.Invoke(Sub() fLogin.Close())

@@ -35,7 +35,7 @@ Public Class fStudent
         RemoveUnnecessaryColumns(fTraining.lvData3)
         RemoveUnnecessaryColumns(cPlan.lvAttendance)
     End Sub
-    Private Sub fRegister_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub fStudent_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         fLogin.Close()
     End Sub
 
