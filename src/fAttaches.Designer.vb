@@ -8,26 +8,26 @@ Partial Class fAttaches
     Private Sub InitializeComponent()
         Me.txtListener = New System.Windows.Forms.TextBox()
         Me.pnlItems = New System.Windows.Forms.Panel()
-        Me.CheckBox21 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox20 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox19 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox18 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox17 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox16 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox15 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox14 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox13 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox12 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire21 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire20 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire19 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire18 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire17 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire16 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire15 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire14 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire13 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire12 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire11 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire10 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire9 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire8 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire7 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire6 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire5 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire4 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire3 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire2 = New System.Windows.Forms.CheckBox()
         Me.Label43 = New System.Windows.Forms.Label()
         Me.btnDownload21 = New System.Windows.Forms.Button()
         Me.btnBrowse21 = New System.Windows.Forms.Button()
@@ -161,7 +161,7 @@ Partial Class fAttaches
         Me.txtUpload1 = New System.Windows.Forms.TextBox()
         Me.chkAccept5 = New System.Windows.Forms.CheckBox()
         Me.chkAccept1 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.chkRequire1 = New System.Windows.Forms.CheckBox()
         Me.fileUpload = New System.Windows.Forms.OpenFileDialog()
         Me.fileDownload = New System.Windows.Forms.SaveFileDialog()
         Me.btnSave = New System.Windows.Forms.Button()
@@ -184,26 +184,26 @@ Partial Class fAttaches
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.pnlItems.AutoScroll = True
-        Me.pnlItems.Controls.Add(Me.CheckBox21)
-        Me.pnlItems.Controls.Add(Me.CheckBox20)
-        Me.pnlItems.Controls.Add(Me.CheckBox19)
-        Me.pnlItems.Controls.Add(Me.CheckBox18)
-        Me.pnlItems.Controls.Add(Me.CheckBox17)
-        Me.pnlItems.Controls.Add(Me.CheckBox16)
-        Me.pnlItems.Controls.Add(Me.CheckBox15)
-        Me.pnlItems.Controls.Add(Me.CheckBox14)
-        Me.pnlItems.Controls.Add(Me.CheckBox13)
-        Me.pnlItems.Controls.Add(Me.CheckBox12)
-        Me.pnlItems.Controls.Add(Me.CheckBox11)
-        Me.pnlItems.Controls.Add(Me.CheckBox10)
-        Me.pnlItems.Controls.Add(Me.CheckBox9)
-        Me.pnlItems.Controls.Add(Me.CheckBox8)
-        Me.pnlItems.Controls.Add(Me.CheckBox7)
-        Me.pnlItems.Controls.Add(Me.CheckBox6)
-        Me.pnlItems.Controls.Add(Me.CheckBox5)
-        Me.pnlItems.Controls.Add(Me.CheckBox4)
-        Me.pnlItems.Controls.Add(Me.CheckBox3)
-        Me.pnlItems.Controls.Add(Me.CheckBox2)
+        Me.pnlItems.Controls.Add(Me.chkRequire21)
+        Me.pnlItems.Controls.Add(Me.chkRequire20)
+        Me.pnlItems.Controls.Add(Me.chkRequire19)
+        Me.pnlItems.Controls.Add(Me.chkRequire18)
+        Me.pnlItems.Controls.Add(Me.chkRequire17)
+        Me.pnlItems.Controls.Add(Me.chkRequire16)
+        Me.pnlItems.Controls.Add(Me.chkRequire15)
+        Me.pnlItems.Controls.Add(Me.chkRequire14)
+        Me.pnlItems.Controls.Add(Me.chkRequire13)
+        Me.pnlItems.Controls.Add(Me.chkRequire12)
+        Me.pnlItems.Controls.Add(Me.chkRequire11)
+        Me.pnlItems.Controls.Add(Me.chkRequire10)
+        Me.pnlItems.Controls.Add(Me.chkRequire9)
+        Me.pnlItems.Controls.Add(Me.chkRequire8)
+        Me.pnlItems.Controls.Add(Me.chkRequire7)
+        Me.pnlItems.Controls.Add(Me.chkRequire6)
+        Me.pnlItems.Controls.Add(Me.chkRequire5)
+        Me.pnlItems.Controls.Add(Me.chkRequire4)
+        Me.pnlItems.Controls.Add(Me.chkRequire3)
+        Me.pnlItems.Controls.Add(Me.chkRequire2)
         Me.pnlItems.Controls.Add(Me.Label43)
         Me.pnlItems.Controls.Add(Me.btnDownload21)
         Me.pnlItems.Controls.Add(Me.btnBrowse21)
@@ -337,211 +337,211 @@ Partial Class fAttaches
         Me.pnlItems.Controls.Add(Me.txtUpload1)
         Me.pnlItems.Controls.Add(Me.chkAccept5)
         Me.pnlItems.Controls.Add(Me.chkAccept1)
-        Me.pnlItems.Controls.Add(Me.CheckBox1)
+        Me.pnlItems.Controls.Add(Me.chkRequire1)
         Me.pnlItems.Location = New System.Drawing.Point(0, 0)
         Me.pnlItems.Name = "pnlItems"
         Me.pnlItems.Size = New System.Drawing.Size(1150, 711)
         Me.pnlItems.TabIndex = 437
         '
-        'CheckBox21
+        'chkRequire21
         '
-        Me.CheckBox21.AutoSize = True
-        Me.CheckBox21.Location = New System.Drawing.Point(14, 1297)
-        Me.CheckBox21.Name = "CheckBox21"
-        Me.CheckBox21.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox21.TabIndex = 563
-        Me.CheckBox21.Text = "Шаардлагатай"
-        Me.CheckBox21.UseVisualStyleBackColor = True
+        Me.chkRequire21.AutoSize = True
+        Me.chkRequire21.Location = New System.Drawing.Point(14, 1297)
+        Me.chkRequire21.Name = "chkRequire21"
+        Me.chkRequire21.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire21.TabIndex = 563
+        Me.chkRequire21.Text = "Шаардлагатай"
+        Me.chkRequire21.UseVisualStyleBackColor = True
         '
-        'CheckBox20
+        'chkRequire20
         '
-        Me.CheckBox20.AutoSize = True
-        Me.CheckBox20.Location = New System.Drawing.Point(14, 1245)
-        Me.CheckBox20.Name = "CheckBox20"
-        Me.CheckBox20.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox20.TabIndex = 555
-        Me.CheckBox20.Text = "Шаардлагатай"
-        Me.CheckBox20.UseVisualStyleBackColor = True
+        Me.chkRequire20.AutoSize = True
+        Me.chkRequire20.Location = New System.Drawing.Point(14, 1245)
+        Me.chkRequire20.Name = "chkRequire20"
+        Me.chkRequire20.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire20.TabIndex = 555
+        Me.chkRequire20.Text = "Шаардлагатай"
+        Me.chkRequire20.UseVisualStyleBackColor = True
         '
-        'CheckBox19
+        'chkRequire19
         '
-        Me.CheckBox19.AutoSize = True
-        Me.CheckBox19.Location = New System.Drawing.Point(14, 1195)
-        Me.CheckBox19.Name = "CheckBox19"
-        Me.CheckBox19.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox19.TabIndex = 548
-        Me.CheckBox19.Text = "Шаардлагатай"
-        Me.CheckBox19.UseVisualStyleBackColor = True
+        Me.chkRequire19.AutoSize = True
+        Me.chkRequire19.Location = New System.Drawing.Point(14, 1195)
+        Me.chkRequire19.Name = "chkRequire19"
+        Me.chkRequire19.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire19.TabIndex = 548
+        Me.chkRequire19.Text = "Шаардлагатай"
+        Me.chkRequire19.UseVisualStyleBackColor = True
         '
-        'CheckBox18
+        'chkRequire18
         '
-        Me.CheckBox18.AutoSize = True
-        Me.CheckBox18.Location = New System.Drawing.Point(14, 1109)
-        Me.CheckBox18.Name = "CheckBox18"
-        Me.CheckBox18.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox18.TabIndex = 541
-        Me.CheckBox18.Text = "Шаардлагатай"
-        Me.CheckBox18.UseVisualStyleBackColor = True
+        Me.chkRequire18.AutoSize = True
+        Me.chkRequire18.Location = New System.Drawing.Point(14, 1109)
+        Me.chkRequire18.Name = "chkRequire18"
+        Me.chkRequire18.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire18.TabIndex = 541
+        Me.chkRequire18.Text = "Шаардлагатай"
+        Me.chkRequire18.UseVisualStyleBackColor = True
         '
-        'CheckBox17
+        'chkRequire17
         '
-        Me.CheckBox17.AutoSize = True
-        Me.CheckBox17.Location = New System.Drawing.Point(14, 1057)
-        Me.CheckBox17.Name = "CheckBox17"
-        Me.CheckBox17.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox17.TabIndex = 536
-        Me.CheckBox17.Text = "Шаардлагатай"
-        Me.CheckBox17.UseVisualStyleBackColor = True
+        Me.chkRequire17.AutoSize = True
+        Me.chkRequire17.Location = New System.Drawing.Point(14, 1057)
+        Me.chkRequire17.Name = "chkRequire17"
+        Me.chkRequire17.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire17.TabIndex = 536
+        Me.chkRequire17.Text = "Шаардлагатай"
+        Me.chkRequire17.UseVisualStyleBackColor = True
         '
-        'CheckBox16
+        'chkRequire16
         '
-        Me.CheckBox16.AutoSize = True
-        Me.CheckBox16.Location = New System.Drawing.Point(14, 1007)
-        Me.CheckBox16.Name = "CheckBox16"
-        Me.CheckBox16.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox16.TabIndex = 529
-        Me.CheckBox16.Text = "Шаардлагатай"
-        Me.CheckBox16.UseVisualStyleBackColor = True
+        Me.chkRequire16.AutoSize = True
+        Me.chkRequire16.Location = New System.Drawing.Point(14, 1007)
+        Me.chkRequire16.Name = "chkRequire16"
+        Me.chkRequire16.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire16.TabIndex = 529
+        Me.chkRequire16.Text = "Шаардлагатай"
+        Me.chkRequire16.UseVisualStyleBackColor = True
         '
-        'CheckBox15
+        'chkRequire15
         '
-        Me.CheckBox15.AutoSize = True
-        Me.CheckBox15.Location = New System.Drawing.Point(14, 918)
-        Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox15.TabIndex = 523
-        Me.CheckBox15.Text = "Шаардлагатай"
-        Me.CheckBox15.UseVisualStyleBackColor = True
+        Me.chkRequire15.AutoSize = True
+        Me.chkRequire15.Location = New System.Drawing.Point(14, 918)
+        Me.chkRequire15.Name = "chkRequire15"
+        Me.chkRequire15.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire15.TabIndex = 523
+        Me.chkRequire15.Text = "Шаардлагатай"
+        Me.chkRequire15.UseVisualStyleBackColor = True
         '
-        'CheckBox14
+        'chkRequire14
         '
-        Me.CheckBox14.AutoSize = True
-        Me.CheckBox14.Location = New System.Drawing.Point(14, 868)
-        Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox14.TabIndex = 518
-        Me.CheckBox14.Text = "Шаардлагатай"
-        Me.CheckBox14.UseVisualStyleBackColor = True
+        Me.chkRequire14.AutoSize = True
+        Me.chkRequire14.Location = New System.Drawing.Point(14, 868)
+        Me.chkRequire14.Name = "chkRequire14"
+        Me.chkRequire14.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire14.TabIndex = 518
+        Me.chkRequire14.Text = "Шаардлагатай"
+        Me.chkRequire14.UseVisualStyleBackColor = True
         '
-        'CheckBox13
+        'chkRequire13
         '
-        Me.CheckBox13.AutoSize = True
-        Me.CheckBox13.Location = New System.Drawing.Point(14, 785)
-        Me.CheckBox13.Name = "CheckBox13"
-        Me.CheckBox13.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox13.TabIndex = 512
-        Me.CheckBox13.Text = "Шаардлагатай"
-        Me.CheckBox13.UseVisualStyleBackColor = True
+        Me.chkRequire13.AutoSize = True
+        Me.chkRequire13.Location = New System.Drawing.Point(14, 785)
+        Me.chkRequire13.Name = "chkRequire13"
+        Me.chkRequire13.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire13.TabIndex = 512
+        Me.chkRequire13.Text = "Шаардлагатай"
+        Me.chkRequire13.UseVisualStyleBackColor = True
         '
-        'CheckBox12
+        'chkRequire12
         '
-        Me.CheckBox12.AutoSize = True
-        Me.CheckBox12.Location = New System.Drawing.Point(14, 735)
-        Me.CheckBox12.Name = "CheckBox12"
-        Me.CheckBox12.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox12.TabIndex = 505
-        Me.CheckBox12.Text = "Шаардлагатай"
-        Me.CheckBox12.UseVisualStyleBackColor = True
+        Me.chkRequire12.AutoSize = True
+        Me.chkRequire12.Location = New System.Drawing.Point(14, 735)
+        Me.chkRequire12.Name = "chkRequire12"
+        Me.chkRequire12.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire12.TabIndex = 505
+        Me.chkRequire12.Text = "Шаардлагатай"
+        Me.chkRequire12.UseVisualStyleBackColor = True
         '
-        'CheckBox11
+        'chkRequire11
         '
-        Me.CheckBox11.AutoSize = True
-        Me.CheckBox11.Location = New System.Drawing.Point(14, 649)
-        Me.CheckBox11.Name = "CheckBox11"
-        Me.CheckBox11.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox11.TabIndex = 499
-        Me.CheckBox11.Text = "Шаардлагатай"
-        Me.CheckBox11.UseVisualStyleBackColor = True
+        Me.chkRequire11.AutoSize = True
+        Me.chkRequire11.Location = New System.Drawing.Point(14, 649)
+        Me.chkRequire11.Name = "chkRequire11"
+        Me.chkRequire11.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire11.TabIndex = 499
+        Me.chkRequire11.Text = "Шаардлагатай"
+        Me.chkRequire11.UseVisualStyleBackColor = True
         '
-        'CheckBox10
+        'chkRequire10
         '
-        Me.CheckBox10.AutoSize = True
-        Me.CheckBox10.Location = New System.Drawing.Point(14, 597)
-        Me.CheckBox10.Name = "CheckBox10"
-        Me.CheckBox10.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox10.TabIndex = 492
-        Me.CheckBox10.Text = "Шаардлагатай"
-        Me.CheckBox10.UseVisualStyleBackColor = True
+        Me.chkRequire10.AutoSize = True
+        Me.chkRequire10.Location = New System.Drawing.Point(14, 597)
+        Me.chkRequire10.Name = "chkRequire10"
+        Me.chkRequire10.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire10.TabIndex = 492
+        Me.chkRequire10.Text = "Шаардлагатай"
+        Me.chkRequire10.UseVisualStyleBackColor = True
         '
-        'CheckBox9
+        'chkRequire9
         '
-        Me.CheckBox9.AutoSize = True
-        Me.CheckBox9.Location = New System.Drawing.Point(14, 547)
-        Me.CheckBox9.Name = "CheckBox9"
-        Me.CheckBox9.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox9.TabIndex = 486
-        Me.CheckBox9.Text = "Шаардлагатай"
-        Me.CheckBox9.UseVisualStyleBackColor = True
+        Me.chkRequire9.AutoSize = True
+        Me.chkRequire9.Location = New System.Drawing.Point(14, 547)
+        Me.chkRequire9.Name = "chkRequire9"
+        Me.chkRequire9.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire9.TabIndex = 486
+        Me.chkRequire9.Text = "Шаардлагатай"
+        Me.chkRequire9.UseVisualStyleBackColor = True
         '
-        'CheckBox8
+        'chkRequire8
         '
-        Me.CheckBox8.AutoSize = True
-        Me.CheckBox8.Location = New System.Drawing.Point(14, 464)
-        Me.CheckBox8.Name = "CheckBox8"
-        Me.CheckBox8.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox8.TabIndex = 480
-        Me.CheckBox8.Text = "Шаардлагатай"
-        Me.CheckBox8.UseVisualStyleBackColor = True
+        Me.chkRequire8.AutoSize = True
+        Me.chkRequire8.Location = New System.Drawing.Point(14, 464)
+        Me.chkRequire8.Name = "chkRequire8"
+        Me.chkRequire8.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire8.TabIndex = 480
+        Me.chkRequire8.Text = "Шаардлагатай"
+        Me.chkRequire8.UseVisualStyleBackColor = True
         '
-        'CheckBox7
+        'chkRequire7
         '
-        Me.CheckBox7.AutoSize = True
-        Me.CheckBox7.Location = New System.Drawing.Point(14, 414)
-        Me.CheckBox7.Name = "CheckBox7"
-        Me.CheckBox7.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox7.TabIndex = 475
-        Me.CheckBox7.Text = "Шаардлагатай"
-        Me.CheckBox7.UseVisualStyleBackColor = True
+        Me.chkRequire7.AutoSize = True
+        Me.chkRequire7.Location = New System.Drawing.Point(14, 414)
+        Me.chkRequire7.Name = "chkRequire7"
+        Me.chkRequire7.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire7.TabIndex = 475
+        Me.chkRequire7.Text = "Шаардлагатай"
+        Me.chkRequire7.UseVisualStyleBackColor = True
         '
-        'CheckBox6
+        'chkRequire6
         '
-        Me.CheckBox6.AutoSize = True
-        Me.CheckBox6.Location = New System.Drawing.Point(14, 332)
-        Me.CheckBox6.Name = "CheckBox6"
-        Me.CheckBox6.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox6.TabIndex = 469
-        Me.CheckBox6.Text = "Шаардлагатай"
-        Me.CheckBox6.UseVisualStyleBackColor = True
+        Me.chkRequire6.AutoSize = True
+        Me.chkRequire6.Location = New System.Drawing.Point(14, 332)
+        Me.chkRequire6.Name = "chkRequire6"
+        Me.chkRequire6.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire6.TabIndex = 469
+        Me.chkRequire6.Text = "Шаардлагатай"
+        Me.chkRequire6.UseVisualStyleBackColor = True
         '
-        'CheckBox5
+        'chkRequire5
         '
-        Me.CheckBox5.AutoSize = True
-        Me.CheckBox5.Location = New System.Drawing.Point(14, 282)
-        Me.CheckBox5.Name = "CheckBox5"
-        Me.CheckBox5.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox5.TabIndex = 462
-        Me.CheckBox5.Text = "Шаардлагатай"
-        Me.CheckBox5.UseVisualStyleBackColor = True
+        Me.chkRequire5.AutoSize = True
+        Me.chkRequire5.Location = New System.Drawing.Point(14, 282)
+        Me.chkRequire5.Name = "chkRequire5"
+        Me.chkRequire5.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire5.TabIndex = 462
+        Me.chkRequire5.Text = "Шаардлагатай"
+        Me.chkRequire5.UseVisualStyleBackColor = True
         '
-        'CheckBox4
+        'chkRequire4
         '
-        Me.CheckBox4.AutoSize = True
-        Me.CheckBox4.Location = New System.Drawing.Point(14, 200)
-        Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox4.TabIndex = 456
-        Me.CheckBox4.Text = "Шаардлагатай"
-        Me.CheckBox4.UseVisualStyleBackColor = True
+        Me.chkRequire4.AutoSize = True
+        Me.chkRequire4.Location = New System.Drawing.Point(14, 200)
+        Me.chkRequire4.Name = "chkRequire4"
+        Me.chkRequire4.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire4.TabIndex = 456
+        Me.chkRequire4.Text = "Шаардлагатай"
+        Me.chkRequire4.UseVisualStyleBackColor = True
         '
-        'CheckBox3
+        'chkRequire3
         '
-        Me.CheckBox3.AutoSize = True
-        Me.CheckBox3.Location = New System.Drawing.Point(14, 142)
-        Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox3.TabIndex = 450
-        Me.CheckBox3.Text = "Шаардлагатай"
-        Me.CheckBox3.UseVisualStyleBackColor = True
+        Me.chkRequire3.AutoSize = True
+        Me.chkRequire3.Location = New System.Drawing.Point(14, 142)
+        Me.chkRequire3.Name = "chkRequire3"
+        Me.chkRequire3.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire3.TabIndex = 450
+        Me.chkRequire3.Text = "Шаардлагатай"
+        Me.chkRequire3.UseVisualStyleBackColor = True
         '
-        'CheckBox2
+        'chkRequire2
         '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(14, 88)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox2.TabIndex = 444
-        Me.CheckBox2.Text = "Шаардлагатай"
-        Me.CheckBox2.UseVisualStyleBackColor = True
+        Me.chkRequire2.AutoSize = True
+        Me.chkRequire2.Location = New System.Drawing.Point(14, 88)
+        Me.chkRequire2.Name = "chkRequire2"
+        Me.chkRequire2.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire2.TabIndex = 444
+        Me.chkRequire2.Text = "Шаардлагатай"
+        Me.chkRequire2.UseVisualStyleBackColor = True
         '
         'Label43
         '
@@ -1877,15 +1877,15 @@ Partial Class fAttaches
         Me.chkAccept1.Text = "Зөвшөөрсөн"
         Me.chkAccept1.UseVisualStyleBackColor = True
         '
-        'CheckBox1
+        'chkRequire1
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(15, 32)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(114, 21)
-        Me.CheckBox1.TabIndex = 437
-        Me.CheckBox1.Text = "Шаардлагатай"
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.chkRequire1.AutoSize = True
+        Me.chkRequire1.Location = New System.Drawing.Point(15, 32)
+        Me.chkRequire1.Name = "chkRequire1"
+        Me.chkRequire1.Size = New System.Drawing.Size(114, 21)
+        Me.chkRequire1.TabIndex = 437
+        Me.chkRequire1.Text = "Шаардлагатай"
+        Me.chkRequire1.UseVisualStyleBackColor = True
         '
         'fileUpload
         '

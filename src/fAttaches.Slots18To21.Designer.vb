@@ -3,26 +3,26 @@ Partial Class fAttaches
 
     Friend WithEvents txtListener As System.Windows.Forms.TextBox
     Friend WithEvents pnlItems As System.Windows.Forms.Panel
-    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox15 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire20 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire19 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire18 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire17 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire16 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire15 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire12 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRequire2 As System.Windows.Forms.CheckBox
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents btnDownload21 As System.Windows.Forms.Button
     Friend WithEvents btnBrowse21 As System.Windows.Forms.Button

@@ -25,7 +25,7 @@ Partial Public Class fAttaches
     Friend WithEvents txtUpload1 As TextBox
     Friend WithEvents chkAccept5 As CheckBox
     Friend WithEvents chkAccept1 As CheckBox
-    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents chkRequire1 As CheckBox
     ''' <summary>
     ''' One dialog instance serves all 21 slots. Settings left by one use, such as FileName, carry
     ''' over to the next slot unless they are reset.

@@ -19,11 +19,11 @@ Public Class AttachmentTests
         Ui.Run(Sub()
                    Dim f = Page()
                    Assert.Equal("unemleh.jpg", f.txtUpload2.Text)
-                   ' CheckBox1 holds the focus while loading, and a focused box is put back to its Tag.
-                   Assert.True(f.chkAccept1.Checked AndAlso f.chkAccept2.Checked AndAlso f.CheckBox1.Checked AndAlso f.CheckBox2.Checked)
+                   ' chkRequire1 holds the focus while loading, and a focused box is put back to its Tag.
+                   Assert.True(f.chkAccept1.Checked AndAlso f.chkAccept2.Checked AndAlso f.chkRequire1.Checked AndAlso f.chkRequire2.Checked)
                    Assert.False(f.btnBrowse2.Enabled OrElse f.btnClear2.Enabled)
                    Assert.Equal("", f.txtUpload3.Text)
-                   Assert.False(f.chkAccept3.Checked OrElse f.CheckBox3.Checked)
+                   Assert.False(f.chkAccept3.Checked OrElse f.chkRequire3.Checked)
                    Assert.True(f.btnBrowse3.Enabled AndAlso f.btnClear3.Enabled)
                End Sub)
     End Sub
