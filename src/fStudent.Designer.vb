@@ -23,14 +23,14 @@ Partial Class fStudent
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.btn6 = New System.Windows.Forms.Button()
+        Me.btnTakeExam = New System.Windows.Forms.Button()
         Me.lblInfo = New System.Windows.Forms.Label()
-        Me.btn5 = New System.Windows.Forms.Button()
-        Me.btn4 = New System.Windows.Forms.Button()
-        Me.btn3 = New System.Windows.Forms.Button()
+        Me.btnAttaches = New System.Windows.Forms.Button()
+        Me.btnExperience = New System.Windows.Forms.Button()
+        Me.btnEducation = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.btn2 = New System.Windows.Forms.Button()
-        Me.btn1 = New System.Windows.Forms.Button()
+        Me.btnGeneral = New System.Windows.Forms.Button()
+        Me.btnTrainings = New System.Windows.Forms.Button()
         Me.pnlForm = New System.Windows.Forms.Panel()
         Me.Panel1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -41,35 +41,35 @@ Partial Class fStudent
         Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.Panel1.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.Panel1.Controls.Add(Me.btn6)
+        Me.Panel1.Controls.Add(Me.btnTakeExam)
         Me.Panel1.Controls.Add(Me.lblInfo)
-        Me.Panel1.Controls.Add(Me.btn5)
-        Me.Panel1.Controls.Add(Me.btn4)
-        Me.Panel1.Controls.Add(Me.btn3)
+        Me.Panel1.Controls.Add(Me.btnAttaches)
+        Me.Panel1.Controls.Add(Me.btnExperience)
+        Me.Panel1.Controls.Add(Me.btnEducation)
         Me.Panel1.Controls.Add(Me.PictureBox1)
-        Me.Panel1.Controls.Add(Me.btn2)
-        Me.Panel1.Controls.Add(Me.btn1)
+        Me.Panel1.Controls.Add(Me.btnGeneral)
+        Me.Panel1.Controls.Add(Me.btnTrainings)
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(300, 738)
         Me.Panel1.TabIndex = 1
         '
-        'btn6
+        'btnTakeExam
         '
-        Me.btn6.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnTakeExam.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn6.FlatAppearance.BorderSize = 0
-        Me.btn6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn6.Font = New System.Drawing.Font("Segoe UI Semibold", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.btn6.Location = New System.Drawing.Point(0, 350)
-        Me.btn6.Name = "btn6"
-        Me.btn6.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn6.Size = New System.Drawing.Size(300, 50)
-        Me.btn6.TabIndex = 20
-        Me.btn6.Text = "Шалгалт өгөх"
-        Me.btn6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn6.UseVisualStyleBackColor = True
-        Me.btn6.Visible = False
+        Me.btnTakeExam.FlatAppearance.BorderSize = 0
+        Me.btnTakeExam.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnTakeExam.Font = New System.Drawing.Font("Segoe UI Semibold", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.btnTakeExam.Location = New System.Drawing.Point(0, 350)
+        Me.btnTakeExam.Name = "btnTakeExam"
+        Me.btnTakeExam.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnTakeExam.Size = New System.Drawing.Size(300, 50)
+        Me.btnTakeExam.TabIndex = 20
+        Me.btnTakeExam.Text = "Шалгалт өгөх"
+        Me.btnTakeExam.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnTakeExam.UseVisualStyleBackColor = True
+        Me.btnTakeExam.Visible = False
         '
         'lblInfo
         '
@@ -81,53 +81,53 @@ Partial Class fStudent
         Me.lblInfo.TabIndex = 19
         Me.lblInfo.Text = "User"
         '
-        'btn5
+        'btnAttaches
         '
-        Me.btn5.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnAttaches.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn5.FlatAppearance.BorderSize = 0
-        Me.btn5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn5.Font = New System.Drawing.Font("Segoe UI", 12.0!)
-        Me.btn5.Location = New System.Drawing.Point(0, 300)
-        Me.btn5.Name = "btn5"
-        Me.btn5.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn5.Size = New System.Drawing.Size(300, 50)
-        Me.btn5.TabIndex = 12
-        Me.btn5.Text = "Хавсралтууд"
-        Me.btn5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn5.UseVisualStyleBackColor = True
+        Me.btnAttaches.FlatAppearance.BorderSize = 0
+        Me.btnAttaches.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnAttaches.Font = New System.Drawing.Font("Segoe UI", 12.0!)
+        Me.btnAttaches.Location = New System.Drawing.Point(0, 300)
+        Me.btnAttaches.Name = "btnAttaches"
+        Me.btnAttaches.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnAttaches.Size = New System.Drawing.Size(300, 50)
+        Me.btnAttaches.TabIndex = 12
+        Me.btnAttaches.Text = "Хавсралтууд"
+        Me.btnAttaches.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAttaches.UseVisualStyleBackColor = True
         '
-        'btn4
+        'btnExperience
         '
-        Me.btn4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnExperience.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn4.FlatAppearance.BorderSize = 0
-        Me.btn4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn4.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn4.Location = New System.Drawing.Point(0, 250)
-        Me.btn4.Name = "btn4"
-        Me.btn4.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn4.Size = New System.Drawing.Size(300, 50)
-        Me.btn4.TabIndex = 11
-        Me.btn4.Text = "Ажлын туршлага"
-        Me.btn4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn4.UseVisualStyleBackColor = True
+        Me.btnExperience.FlatAppearance.BorderSize = 0
+        Me.btnExperience.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnExperience.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExperience.Location = New System.Drawing.Point(0, 250)
+        Me.btnExperience.Name = "btnExperience"
+        Me.btnExperience.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnExperience.Size = New System.Drawing.Size(300, 50)
+        Me.btnExperience.TabIndex = 11
+        Me.btnExperience.Text = "Ажлын туршлага"
+        Me.btnExperience.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnExperience.UseVisualStyleBackColor = True
         '
-        'btn3
+        'btnEducation
         '
-        Me.btn3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnEducation.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn3.FlatAppearance.BorderSize = 0
-        Me.btn3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn3.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn3.Location = New System.Drawing.Point(0, 200)
-        Me.btn3.Name = "btn3"
-        Me.btn3.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn3.Size = New System.Drawing.Size(300, 50)
-        Me.btn3.TabIndex = 10
-        Me.btn3.Text = "Боловсрол"
-        Me.btn3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn3.UseVisualStyleBackColor = True
+        Me.btnEducation.FlatAppearance.BorderSize = 0
+        Me.btnEducation.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnEducation.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEducation.Location = New System.Drawing.Point(0, 200)
+        Me.btnEducation.Name = "btnEducation"
+        Me.btnEducation.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnEducation.Size = New System.Drawing.Size(300, 50)
+        Me.btnEducation.TabIndex = 10
+        Me.btnEducation.Text = "Боловсрол"
+        Me.btnEducation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnEducation.UseVisualStyleBackColor = True
         '
         'PictureBox1
         '
@@ -142,39 +142,39 @@ Partial Class fStudent
         Me.PictureBox1.TabIndex = 9
         Me.PictureBox1.TabStop = False
         '
-        'btn2
+        'btnGeneral
         '
-        Me.btn2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnGeneral.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn2.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.btn2.FlatAppearance.BorderSize = 0
-        Me.btn2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn2.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn2.Location = New System.Drawing.Point(0, 150)
-        Me.btn2.Name = "btn2"
-        Me.btn2.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn2.Size = New System.Drawing.Size(300, 50)
-        Me.btn2.TabIndex = 1
-        Me.btn2.Text = "Үндсэн мэдээлэл"
-        Me.btn2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn2.UseVisualStyleBackColor = False
+        Me.btnGeneral.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.btnGeneral.FlatAppearance.BorderSize = 0
+        Me.btnGeneral.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnGeneral.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnGeneral.Location = New System.Drawing.Point(0, 150)
+        Me.btnGeneral.Name = "btnGeneral"
+        Me.btnGeneral.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnGeneral.Size = New System.Drawing.Size(300, 50)
+        Me.btnGeneral.TabIndex = 1
+        Me.btnGeneral.Text = "Үндсэн мэдээлэл"
+        Me.btnGeneral.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnGeneral.UseVisualStyleBackColor = False
         '
-        'btn1
+        'btnTrainings
         '
-        Me.btn1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.btnTrainings.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btn1.BackColor = System.Drawing.SystemColors.ControlDark
-        Me.btn1.FlatAppearance.BorderSize = 0
-        Me.btn1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btn1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn1.Location = New System.Drawing.Point(0, 100)
-        Me.btn1.Name = "btn1"
-        Me.btn1.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
-        Me.btn1.Size = New System.Drawing.Size(300, 50)
-        Me.btn1.TabIndex = 0
-        Me.btn1.Text = "Сургалтууд"
-        Me.btn1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.btn1.UseVisualStyleBackColor = False
+        Me.btnTrainings.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.btnTrainings.FlatAppearance.BorderSize = 0
+        Me.btnTrainings.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnTrainings.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnTrainings.Location = New System.Drawing.Point(0, 100)
+        Me.btnTrainings.Name = "btnTrainings"
+        Me.btnTrainings.Padding = New System.Windows.Forms.Padding(20, 0, 0, 0)
+        Me.btnTrainings.Size = New System.Drawing.Size(300, 50)
+        Me.btnTrainings.TabIndex = 0
+        Me.btnTrainings.Text = "Сургалтууд"
+        Me.btnTrainings.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnTrainings.UseVisualStyleBackColor = False
         '
         'pnlForm
         '
@@ -208,13 +208,13 @@ Partial Class fStudent
     End Sub
 
     Friend WithEvents Panel1 As Panel
-    Friend WithEvents btn5 As Button
-    Friend WithEvents btn4 As Button
-    Friend WithEvents btn3 As Button
+    Friend WithEvents btnAttaches As Button
+    Friend WithEvents btnExperience As Button
+    Friend WithEvents btnEducation As Button
     Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents btn2 As Button
-    Friend WithEvents btn1 As Button
+    Friend WithEvents btnGeneral As Button
+    Friend WithEvents btnTrainings As Button
     Friend WithEvents lblInfo As Label
     Friend WithEvents pnlForm As Panel
-    Friend WithEvents btn6 As Button
+    Friend WithEvents btnTakeExam As Button
 End Class

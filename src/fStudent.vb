@@ -16,7 +16,7 @@ Public Class fStudent
         'Load all forms
         AddForm(fGeneral)
         ' Each AddForm clears the panel, so only the last one added (fTraining) stays visible,
-        ' matching btn1's initial highlight.
+        ' matching the initial highlight of btnTrainings.
         AddForm(fEducation)
         AddForm(fExperience)
         AddForm(fAttaches)
@@ -39,43 +39,43 @@ Public Class fStudent
         fLogin.Close()
     End Sub
 
-    Private Sub btn1_Click(sender As Object, e As EventArgs) Handles btn1.Click
+    Private Sub btnTrainings_Click(sender As Object, e As EventArgs) Handles btnTrainings.Click
         SetSelectedButton(sender.name)
         AddForm(fTraining)
     End Sub
 
-    Private Sub btn2_Click(sender As Object, e As EventArgs) Handles btn2.Click
+    Private Sub btnGeneral_Click(sender As Object, e As EventArgs) Handles btnGeneral.Click
         SetSelectedButton(sender.name)
         AddForm(fGeneral)
     End Sub
 
-    Private Sub btn3_Click(sender As Object, e As EventArgs) Handles btn3.Click
+    Private Sub btnEducation_Click(sender As Object, e As EventArgs) Handles btnEducation.Click
         SetSelectedButton(sender.name)
         AddForm(fEducation)
     End Sub
 
-    Private Sub btn4_Click(sender As Object, e As EventArgs) Handles btn4.Click
+    Private Sub btnExperience_Click(sender As Object, e As EventArgs) Handles btnExperience.Click
         SetSelectedButton(sender.name)
         AddForm(fExperience)
     End Sub
 
-    Private Sub btn5_Click(sender As Object, e As EventArgs) Handles btn5.Click
+    Private Sub btnAttaches_Click(sender As Object, e As EventArgs) Handles btnAttaches.Click
         SetSelectedButton(sender.name)
         AddForm(fAttaches)
     End Sub
-    Private Sub btn6_Click(sender As Object, e As EventArgs) Handles btn6.Click
+    Private Sub btnTakeExam_Click(sender As Object, e As EventArgs) Handles btnTakeExam.Click
         SetSelectedButton(sender.name)
     End Sub
 
 
     Private Sub SetSelectedButton(_name As String)
         ' Only the matching button gets the darker shade.
-        btn1.BackColor = If(_name = "btn1", GetColor(160), GetColor(200))
-        btn2.BackColor = If(_name = "btn2", GetColor(160), GetColor(200))
-        btn3.BackColor = If(_name = "btn3", GetColor(160), GetColor(200))
-        btn4.BackColor = If(_name = "btn4", GetColor(160), GetColor(200))
-        btn5.BackColor = If(_name = "btn5", GetColor(160), GetColor(200))
-        btn6.BackColor = If(_name = "btn6", GetColor(160), GetColor(200))
+        btnTrainings.BackColor = If(_name = "btnTrainings", GetColor(160), GetColor(200))
+        btnGeneral.BackColor = If(_name = "btnGeneral", GetColor(160), GetColor(200))
+        btnEducation.BackColor = If(_name = "btnEducation", GetColor(160), GetColor(200))
+        btnExperience.BackColor = If(_name = "btnExperience", GetColor(160), GetColor(200))
+        btnAttaches.BackColor = If(_name = "btnAttaches", GetColor(160), GetColor(200))
+        btnTakeExam.BackColor = If(_name = "btnTakeExam", GetColor(160), GetColor(200))
     End Sub
     Private Sub AddForm(_form As Form)
         Cursor = Cursors.WaitCursor

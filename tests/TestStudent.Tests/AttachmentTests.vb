@@ -3,7 +3,7 @@ Imports System.IO
 Public Class AttachmentTests
     Private Shared Function Page() As TestStudent.fAttaches
         LogIn("bold01", "secret1")
-        Forms.fStudent.btn5.PerformClick()
+        Forms.fStudent.btnAttaches.PerformClick()
         Pump(Function() Forms.fAttaches.txtUpload1.Text = "diplom.pdf")
         Return Forms.fAttaches
     End Function

@@ -32,8 +32,8 @@ Public Class EducationTests
                    LogIn("bold01", "secret1")
                    Dim s = Forms.fStudent
                    Assert.Same(Forms.fTraining, s.pnlForm.Controls.Cast(Of Control).Single())
-                   For Each p In {(s.btn2, CType(Forms.fGeneral, Form)), (s.btn3, Forms.fEducation), (s.btn4, Forms.fExperience),
-                                  (s.btn5, Forms.fAttaches), (s.btn1, Forms.fTraining)}
+                   For Each p In {(s.btnGeneral, CType(Forms.fGeneral, Form)), (s.btnEducation, Forms.fEducation), (s.btnExperience, Forms.fExperience),
+                                  (s.btnAttaches, Forms.fAttaches), (s.btnTrainings, Forms.fTraining)}
                        p.Item1.PerformClick()
                        Assert.Same(p.Item2, s.pnlForm.Controls.Cast(Of Control).Single())
                        Assert.True(p.Item2.Visible)
@@ -47,7 +47,7 @@ Public Class EducationTests
         Ui.Run(Sub()
                    LogIn("bold01", "secret1")
                    Dim f = Forms.fEducation, c = Forms.cEducation
-                   Forms.fStudent.btn3.PerformClick()
+                   Forms.fStudent.btnEducation.PerformClick()
                    Pump(Function() f.lvEducation.Items.Count = 2)
                    Assert.Equal("1|Шинжлэх Ухаан Технологийн Их Сургууль|2015-09-01|2019-06-15|Барилгын инженер|3.2|D19004512|", Rows(f.lvEducation)(0))
 
@@ -87,7 +87,7 @@ Public Class EducationTests
         Ui.Run(Sub()
                    LogIn("bold01", "secret1")
                    Dim f = Forms.fExperience, c = Forms.cExperience
-                   Forms.fStudent.btn4.PerformClick()
+                   Forms.fStudent.btnExperience.PerformClick()
                    Pump(Function() f.lvExperience.Items.Count = 2)
                    Assert.Equal("1|Дархан Констракшн ХХК|Инженер|2019-08-01|2021-12-31|Шилжсэн", Rows(f.lvExperience)(0))
                    ' A stored row has the cells of a row that the dialog adds, no more.

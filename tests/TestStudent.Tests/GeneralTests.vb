@@ -4,7 +4,7 @@ Imports System.IO
 Public Class GeneralTests
     Private Shared Function Page() As TestStudent.fGeneral
         LogIn("bold01", "secret1")
-        Forms.fStudent.btn2.PerformClick()
+        Forms.fStudent.btnGeneral.PerformClick()
         Pump(Function() Forms.fGeneral.txtUsername.Text = "bold01")
         Return Forms.fGeneral
     End Function
