@@ -13,8 +13,8 @@ Partial Public Class cTest
         lblProcessing.Left = 0
         ' Equal minimum and maximum sizes lock the form to the primary screen's size, so it cannot
         ' be resized.
-        Me.MinimumSize = New Point(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
-        Me.MaximumSize = New Point(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
+        Me.MinimumSize = New Size(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
+        Me.MaximumSize = New Size(Screen.PrimaryScreen.Bounds.Width, Screen.PrimaryScreen.Bounds.Height)
         ' lblProcessing is sized to cover the whole form.
         lblProcessing.Width = Me.Width
         lblProcessing.Height = Me.Height
@@ -101,7 +101,7 @@ Partial Public Class cTest
         For ind = 1 To 100
             ' The panel must hold lblTest1 through lblTest100; only the first testList.Count of
             ' them are shown, and any tests beyond 100 get no label.
-            CType(pnlNumbers.Controls("lblTest" & ind), Label).Visible = ind <= testList.Count
+            pnlNumbers.Controls("lblTest" & ind).Visible = ind <= testList.Count
         Next
     End Sub
 

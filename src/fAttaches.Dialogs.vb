@@ -71,7 +71,7 @@ Partial Public Class fAttaches
         fileDownload.FileName = txtUpload1.Text
         ' The slot number is taken from the button name the same way as for browsing, so
         ' "btnDownload7" gives "7". It tells the dialog's handlers which slot is being saved.
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -84,7 +84,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload2.Text.Substring(txtUpload2.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload2.Text.Substring(txtUpload2.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload2.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload3.Text.Substring(txtUpload3.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload3.Text.Substring(txtUpload3.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload3.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -102,7 +102,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload4.Text.Substring(txtUpload4.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload4.Text.Substring(txtUpload4.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload4.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload5.Text.Substring(txtUpload5.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload5.Text.Substring(txtUpload5.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload5.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -120,7 +120,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload6.Text.Substring(txtUpload6.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload6.Text.Substring(txtUpload6.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload6.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -129,7 +129,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload7.Text.Substring(txtUpload7.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload7.Text.Substring(txtUpload7.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload7.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload8.Text.Substring(txtUpload8.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload8.Text.Substring(txtUpload8.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload8.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload9.Text.Substring(txtUpload9.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload9.Text.Substring(txtUpload9.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload9.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload10.Text.Substring(txtUpload10.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload10.Text.Substring(txtUpload10.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload10.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -165,7 +165,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload11.Text.Substring(txtUpload11.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload11.Text.Substring(txtUpload11.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload11.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -174,7 +174,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload12.Text.Substring(txtUpload12.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload12.Text.Substring(txtUpload12.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload12.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -183,7 +183,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload13.Text.Substring(txtUpload13.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload13.Text.Substring(txtUpload13.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload13.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload14.Text.Substring(txtUpload14.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload14.Text.Substring(txtUpload14.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload14.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -201,7 +201,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload15.Text.Substring(txtUpload15.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload15.Text.Substring(txtUpload15.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload15.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -210,7 +210,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload16.Text.Substring(txtUpload16.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload16.Text.Substring(txtUpload16.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload16.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload17.Text.Substring(txtUpload17.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload17.Text.Substring(txtUpload17.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload17.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload18.Text.Substring(txtUpload18.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload18.Text.Substring(txtUpload18.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload18.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -237,7 +237,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload19.Text.Substring(txtUpload19.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload19.Text.Substring(txtUpload19.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload19.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload20.Text.Substring(txtUpload20.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload20.Text.Substring(txtUpload20.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload20.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class fAttaches
             "Files (*." & txtUpload21.Text.Substring(txtUpload21.Text.LastIndexOf(".") + 1) & ")|*." & txtUpload21.Text.Substring(txtUpload21.Text.LastIndexOf(".") + 1),
             "All files (*., *.)|*.")
         fileDownload.FileName = txtUpload21.Text
-        fileDownload.Tag = sender.name.ToString.Replace("btnDownload", "")
+        fileDownload.Tag = sender.Name.Replace("btnDownload", "")
         fileDownload.ShowDialog()
     End Sub
 

@@ -21,8 +21,6 @@ Partial Public Class fAttaches
                     Await FS.db.Collection(FS.col).Document(FS.studentDoc.Id).UpdateAsync(registerMap)
                 End If
                 _txt.Text = ""
-            Else
-
             End If
         Catch ex As Exception
             MsgBox("Интернэт холболтоо шалгана уу")

@@ -1,4 +1,3 @@
-Imports TestStudent.clsShare
 Imports Google.Cloud.Storage.V1
 Imports Google.Cloud.Firestore
 Imports Google.Apis.Storage.v1

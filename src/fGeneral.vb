@@ -93,8 +93,6 @@ Public Class fGeneral
             picImage.AccessibleName = registerMap.Values(registerMap.Keys.ToList.IndexOf("image"))
             picImage.AccessibleDescription = picImage.AccessibleName
             tmrImage.Start()
-        Else
-
         End If
 
     End Sub
@@ -219,8 +217,6 @@ Public Class fGeneral
 
                 picImage.AccessibleName = ""
                 picImage.Image = Nothing
-            Else
-
             End If
             Return True
         Catch ex As Exception

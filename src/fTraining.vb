@@ -470,8 +470,7 @@ Public Class fTraining
         Return String.Join(" ", cTest.testList)
     End Function
     Private Function CheckApp(_count As Integer, _msg As String) As Boolean
-        Dim proArr As Process() = Process.GetProcesses()
-        For Each proc As Process In proArr
+        For Each proc As Process In Process.GetProcesses()
             If proc.Id = Process.GetCurrentProcess.Id Then
                 Continue For
             End If
@@ -495,8 +494,7 @@ Public Class fTraining
         End If
     End Function
     Sub CloseApps()
-        Dim proArr As Process() = Process.GetProcesses()
-        For Each proc As Process In proArr
+        For Each proc As Process In Process.GetProcesses()
             If proc.Id = Process.GetCurrentProcess.Id Then
                 Continue For
             End If
