@@ -4,8 +4,6 @@ Imports Google.Cloud.Firestore
 Partial Public Class cTest
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Dim deactiveCount As Int32 = 0                      ' bien dem so lan deactivate
     Public testList As New List(Of String)              ' danh sach bai test
     Public testStatusList As New List(Of Int32)         ' danh sach trang thai

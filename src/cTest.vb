@@ -41,15 +41,7 @@ Partial Public Class cTest
     Public id As String
     Public start As String
 
-    ''' <summary>
-    ''' This single line declares three fields; the two Booleans start as False and the string
-    ''' starts as Nothing.
-    ''' </summary>
     Public test As String, finished As Boolean, closeAble As Boolean
-    ''' <summary>
-    ''' This map is Private and stays Nothing until it is assigned; the three counters below are
-    ''' Private too and start at 0.
-    ''' </summary>
     Dim finishMap As Dictionary(Of String, Object)
     Dim rightCount As Integer
     Dim wrongCount As Integer

@@ -3,9 +3,6 @@ Imports Google.Cloud.Firestore
 Partial Public Class fAttaches
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This holds designer-created components so they are disposed together with the form.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents txtUpload6 As TextBox
@@ -38,11 +35,6 @@ Partial Public Class fAttaches
     Friend WithEvents btnSave As Button
     Friend WithEvents lbl1 As Label
 
-    ''' <summary>
-    ''' The key and value types match the dictionary shape Firestore takes and returns for document
-    ''' fields. Values arrive untyped, so each one needs a type check or conversion before it is
-    ''' used.
-    ''' </summary>
     Dim registerMap As Dictionary(Of String, Object)
     Dim loaded As Boolean
     ''' <summary>

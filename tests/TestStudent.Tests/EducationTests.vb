@@ -1,4 +1,4 @@
-' Jobs 5, 8, 9 and 10: the main window's pages, the education and experience lists with their
+' The main window's pages, the education and experience lists with their
 ' dialogs, and the diploma check.
 Public Class EducationTests
     Const Saved = "Мэдээлэл амжилттай шинэчлэгдлээ."

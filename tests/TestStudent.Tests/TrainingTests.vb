@@ -1,4 +1,4 @@
-' Jobs 12-14 (up to the exam window opening): the Trainings page, registering, the plan, starting an exam.
+' Up to the exam window opening: the Trainings page, registering, the plan, starting an exam.
 Imports Google.Cloud.Firestore
 Imports Map = System.Collections.Generic.Dictionary(Of String, Object)
 
