@@ -102,19 +102,19 @@ Module FS
     End Function
 
     Public col As String = ""
-    Async Function CheckStudent(_register As String, _password As String) As Task(Of Integer)
+    Async Function CheckStudent(_username As String, _password As String) As Task(Of Integer)
         Try
             col = "student"
-            studentQuery = Await db.Collection("student").WhereEqualTo("username", _register).WhereEqualTo("password", _password).GetSnapshotAsync
+            studentQuery = Await db.Collection("student").WhereEqualTo("username", _username).WhereEqualTo("password", _password).GetSnapshotAsync
         Catch ex As Exception
             Return -1
         End Try
         If studentQuery.Count = 1 Then Return 1
 
-        'training
+        'register
         Try
             col = "register"
-            studentQuery = Await db.Collection("register").WhereEqualTo("username", _register).WhereEqualTo("password", _password).GetSnapshotAsync
+            studentQuery = Await db.Collection("register").WhereEqualTo("username", _username).WhereEqualTo("password", _password).GetSnapshotAsync
         Catch ex As Exception
             Return -1
         End Try
@@ -123,7 +123,7 @@ Module FS
         'draft
         Try
             col = "draft"
-            studentQuery = Await db.Collection("draft").WhereEqualTo("username", _register).WhereEqualTo("password", _password).GetSnapshotAsync
+            studentQuery = Await db.Collection("draft").WhereEqualTo("username", _username).WhereEqualTo("password", _password).GetSnapshotAsync
         Catch ex As Exception
             Return -1
         End Try
@@ -142,19 +142,19 @@ Module FS
         End Try
     End Sub
 
-    Async Function CheckUserNameExist(_register As String) As Task(Of Boolean)
+    Async Function CheckUserNameExist(_username As String) As Task(Of Boolean)
         Try
             col = "student"
-            studentQuery = Await db.Collection(col).WhereEqualTo("username", _register).GetSnapshotAsync
+            studentQuery = Await db.Collection(col).WhereEqualTo("username", _username).GetSnapshotAsync
         Catch ex As Exception
             Return True
         End Try
         If studentQuery.Count = 1 Then Return True
 
-        'training
+        'register
         Try
             col = "register"
-            studentQuery = Await db.Collection(col).WhereEqualTo("username", _register).GetSnapshotAsync
+            studentQuery = Await db.Collection(col).WhereEqualTo("username", _username).GetSnapshotAsync
         Catch ex As Exception
             Return True
         End Try
@@ -163,7 +163,7 @@ Module FS
         'draft
         Try
             col = "draft"
-            studentQuery = Await db.Collection(col).WhereEqualTo("username", _register).GetSnapshotAsync
+            studentQuery = Await db.Collection(col).WhereEqualTo("username", _username).GetSnapshotAsync
         Catch ex As Exception
             Return True
         End Try
@@ -172,12 +172,12 @@ Module FS
         Return False
     End Function
 
-    Public trainingSS As QuerySnapshot
+    Public trainingSnapshot As QuerySnapshot
     Async Function LoadTraining() As Task(Of Boolean)
 
-        trainingSS = Await db.Collection("training").WhereEqualTo("done", True).GetSnapshotAsync
+        trainingSnapshot = Await db.Collection("training").WhereEqualTo("done", True).GetSnapshotAsync
 
-        Return trainingSS.Count > 0
+        Return trainingSnapshot.Count > 0
     End Function
 
 End Module

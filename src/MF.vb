@@ -154,9 +154,9 @@ Module MF
     Public Function SetImage(_file As String, _pic As PictureBox, _save As Boolean) As String
         Dim img As Bitmap = Bitmap.FromFile(_file)
         Dim tempImg As New Bitmap(img.Width, img.Height)
-        For px As Integer = 0 To img.Width - 1
-            For x As Integer = 0 To img.Height - 1
-                tempImg.SetPixel(px, x, img.GetPixel(px, x))
+        For x As Integer = 0 To img.Width - 1
+            For y As Integer = 0 To img.Height - 1
+                tempImg.SetPixel(x, y, img.GetPixel(x, y))
             Next
         Next
         img.Dispose()

@@ -99,7 +99,7 @@ Public Class fRegister
                 MsgBox("Энэ нэвтрэх нэрээр өөр хэрэглэгч бүртгүүлсэн байна.")
                 count = count + 1
             Else
-                Dim registered As Boolean = Await CreateStudent(FS.trainingSS(cmbTrainings.SelectedIndex).ToDictionary, cmbTrainings.AutoCompleteCustomSource(cmbTrainings.SelectedIndex))
+                Dim registered As Boolean = Await CreateStudent(FS.trainingSnapshot(cmbTrainings.SelectedIndex).ToDictionary, cmbTrainings.AutoCompleteCustomSource(cmbTrainings.SelectedIndex))
                 If registered Then
                     fLogin.txtUsername.Text = txtUsername.Text
                     fLogin.txtPassword.Text = txtPassword1.Text
@@ -250,9 +250,9 @@ Public Class fRegister
         cmbTrainings.AutoCompleteCustomSource.Clear()
         Dim isLoaded As Boolean = Await FS.LoadTraining()
         If isLoaded Then
-            For i As Integer = 0 To FS.trainingSS.Count - 1
-                cmbTrainings.Items.Add((i + 1) & ". " & MF.GetMapValue(FS.trainingSS(i).ToDictionary, "name"))
-                cmbTrainings.AutoCompleteCustomSource.Add(FS.trainingSS(i).Id)
+            For i As Integer = 0 To FS.trainingSnapshot.Count - 1
+                cmbTrainings.Items.Add((i + 1) & ". " & MF.GetMapValue(FS.trainingSnapshot(i).ToDictionary, "name"))
+                cmbTrainings.AutoCompleteCustomSource.Add(FS.trainingSnapshot(i).Id)
             Next
             cmbTrainings.SelectedIndex = 0
         Else

@@ -140,7 +140,7 @@ Public Class RegisterTests
                    Assert.Equal("77001122", FS.GetRegisterPhone().Result)
                    Assert.True(Forms.fRegister.btnRegister.Enabled)
                    Assert.True(FS.LoadTraining().Result)
-                   Assert.Equal({"training1", "training2"}, FS.trainingSS.Documents.Select(Function(d) d.Id))
+                   Assert.Equal({"training1", "training2"}, FS.trainingSnapshot.Documents.Select(Function(d) d.Id))
                    FS.db.Collection("admin").Document("phone").DeleteAsync().Wait()
                    For Each id In {"training1", "training2"}
                        FS.db.Collection("training").Document(id).UpdateAsync("done", False).Wait()
